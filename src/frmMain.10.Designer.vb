@@ -1,0 +1,55 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_BbnSijiOshi_Teiko1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label333 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BbnSijiOshi_Kjyu1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label334 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_BbnOryk As System.Windows.Forms.GroupBox
+    Friend WithEvents Label354 As System.Windows.Forms.Label
+    Friend WithEvents Label355 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BbnOryk_m2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BbnOryk_Teiko2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BbnOryk_Kjyu2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_BbnOryk_m1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label360 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BbnOryk_Teiko1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents Txt_BbnOryk_Kjyu1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents Tab_P102 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_Dasetu As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Dasetu_Naka24 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Dasetu_Uchi As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_UchiN As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_UchiN_Jidou As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_UchiN_Inval As System.Windows.Forms.RadioButton
+    Friend WithEvents Tab_P101 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_Tenba As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_Neire As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel37 As System.Windows.Forms.Panel
+    Friend WithEvents Rdb_Neire_BL As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Neire_L As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_Xval As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Neire_Xval As System.Windows.Forms.TextBox
+    Friend WithEvents Tab_P100 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_Frame As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_Dmn1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Dmn1_Fskmae As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Dmn1_Fskato As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_Oryk As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Caloryk_Dan As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Caloryk_Mom As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_Zakutu As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Zakutu_TosutuB As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Zakutu_Tosutu As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_Dmn2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Dmn2_Fskmae As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Dmn2_Fskato As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_GaiY As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents Rdb_GaiY_Kangen As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_GaiY_Nini As System.Windows.Forms.RadioButton
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Txt_GaiY_NiniTakasa As System.Windows.Forms.TextBox
+End Class

@@ -1,0 +1,63 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Rdb_Hari_Hgata As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Hari_Kaku As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_0004 As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Kui_Hgata As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Kui_Kokn As System.Windows.Forms.RadioButton
+    Friend WithEvents Grp_FskKui_Genkyo As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel19 As System.Windows.Forms.Panel
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Grp_FskKui_Taiyou As System.Windows.Forms.GroupBox
+    Friend WithEvents Grp_FskHari As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_FskHari_Fskryo As System.Windows.Forms.TextBox
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents Txt_FskHari_Fskspeed As System.Windows.Forms.TextBox
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Grp_FskKui As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_Caloryk As System.Windows.Forms.GroupBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Panel33 As System.Windows.Forms.Panel
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_Naka24 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label128 As System.Windows.Forms.Label
+    Friend WithEvents Label137 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Rdb_Naka24_Concre2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Naka24_Concre3 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Naka24_Concre1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Naka24_Semeto2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Rdb_Naka24_Semeto1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Naka24_Dageki As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_Naka29 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label119 As System.Windows.Forms.Label
+    Friend WithEvents Rdb_Naka29_Dageki2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label120 As System.Windows.Forms.Label
+    Friend WithEvents Rdb_Naka29_Sement2 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label127 As System.Windows.Forms.Label
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents Rdb_Naka29_Sement1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Naka29_Dageki1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Dasetu_Naka29 As System.Windows.Forms.RadioButton
+    Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents GridofWave As MRP_GATE.GARDENIA_GRID
+    Friend WithEvents Grp_Lbuntan As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofCombi000 As MRP_GATE.GARDENIA_GRID
+    Friend WithEvents GridofKuiSeko As MRP_GATE.GARDENIA_GRID
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_HKui34_t2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_HKui34_t1 As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_HKui34_Katalog As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_HKui34_B As System.Windows.Forms.TextBox
+    Friend WithEvents Cmb_HKui34_Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt_HKui34_H As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_HKui3_L As System.Windows.Forms.TextBox
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_Sbuntan As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sbuntan_Kui2 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sbuntan_Kui4 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Sbuntan_Kui1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sbuntan_Kui3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Hari2_L As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Hari2_L As System.Windows.Forms.Label
+    Friend WithEvents Txt_Hari1_L As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Hari1_L As System.Windows.Forms.Label
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents Btn_Doso_Right As System.Windows.Forms.Button
+    Friend WithEvents Btn_Doso_Left As System.Windows.Forms.Button
+    Friend WithEvents Cmb_Doso_Kui As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_Doso_Copy As System.Windows.Forms.Button
+    Friend WithEvents Panel75 As System.Windows.Forms.Panel
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Panel77 As System.Windows.Forms.Panel
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Panel76 As System.Windows.Forms.Panel
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0107 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Umi_Tanjyu As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Tenba_HHWL As System.Windows.Forms.TextBox
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Tenba_Yoyu As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Tenba_Hako As System.Windows.Forms.TextBox
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents Grp_Kaze As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Grp_RrkKaze As System.Windows.Forms.GroupBox
+    Friend WithEvents Label143 As System.Windows.Forms.Label
+    Friend WithEvents Txt_RrkKaze_Keisu As System.Windows.Forms.TextBox
+    Friend WithEvents Label144 As System.Windows.Forms.Label
+    Friend WithEvents Txt_RrkKaze_Gasuto As System.Windows.Forms.TextBox
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Txt_RrkKaze_A As System.Windows.Forms.TextBox
+    Friend WithEvents Grp_RrkKaze_Direct As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_RrkKaze_Direct_Long As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_RrkKaze_Direct_Short As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_Kaze_Density As System.Windows.Forms.TextBox
+    Friend WithEvents Grp_UkiKaze As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_UkiKaze_Keisu As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Kaze_Speed As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Label118 As System.Windows.Forms.Label
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_Kenin As System.Windows.Forms.GroupBox
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Kenin_Pow As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_Setugan As System.Windows.Forms.GroupBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Setugan_Pow As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents GridofGPow2 As AEC_GRID
+    Friend WithEvents Btn_Hgai_Copy As System.Windows.Forms.Button
+    Friend WithEvents Cmb_Hgai_CaseNo As System.Windows.Forms.ComboBox
+    Friend WithEvents Btn_Hgai_LLeft As System.Windows.Forms.Button
+    Friend WithEvents Btn_Hgai_Left As System.Windows.Forms.Button
+    Friend WithEvents Btn_Hgai_RRight As System.Windows.Forms.Button
+    Friend WithEvents Btn_Hgai_Right As System.Windows.Forms.Button
+    Friend WithEvents GridofGPow1 As AEC_GRID
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Rdb_Hari_Nasi As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_KentoCheck As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Direct_Short As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_Direct_Long As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_Cyoryu As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Cyoryu_Keisu As System.Windows.Forms.TextBox
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Txt_Cyoryu_Speed As System.Windows.Forms.TextBox
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_Cyoryu_Kento As System.Windows.Forms.GroupBox
+    Friend WithEvents Rdb_Cyoryu_Long As System.Windows.Forms.RadioButton
+    Friend WithEvents Rdb_Cyoryu_Short As System.Windows.Forms.RadioButton
+End Class

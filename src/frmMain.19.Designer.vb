@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Grp_RenketuChk As GroupBox
+    Friend WithEvents Label170 As Label
+    Friend WithEvents Txt_RenketuChk_Kyoheni As TextBox
+    Friend WithEvents Grp_Fmnu_Add As GroupBox
+    Friend WithEvents Txt_Fmnu_Add_L As TextBox
+    Friend WithEvents Label198 As Label
+    Friend WithEvents Txt_Fmnu_Add_S As TextBox
+    Friend WithEvents Label200 As Label
+    Friend WithEvents GroupBox3 As GroupBox
+    Friend WithEvents Grp_UkiKaze_Add As GroupBox
+    Friend WithEvents Txt_UkiKaze_Add_L As TextBox
+    Friend WithEvents Label195 As Label
+    Friend WithEvents Txt_UkiKaze_Add_S As TextBox
+    Friend WithEvents Label202 As Label
+    Friend WithEvents Panel100 As Panel
+    Friend WithEvents Label211 As Label
+    Friend WithEvents Grp_Pmnu As GroupBox
+    Friend WithEvents Grp_Fmnu As GroupBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents Txt_Pmnu_S_ShipL As TextBox
+    Friend WithEvents Label215 As Label
+    Friend WithEvents Label217 As Label
+    Friend WithEvents Txt_Pmnu_Kissui As TextBox
+    Friend WithEvents Label214 As Label
+    Friend WithEvents PictureBox7 As PictureBox
+    Friend WithEvents Label62 As Label
+    Friend WithEvents Label218 As Label
+    Friend WithEvents Label220 As Label
+    Friend WithEvents Chk_Doso_Kui As CheckBox
+    Friend WithEvents Txt_HKui2_L As TextBox
+    Friend WithEvents Txt_HKui4_L As TextBox
+    Friend WithEvents Gpb_KKui As GroupBox
+    Friend WithEvents Label222 As Label
+    Friend WithEvents Label227 As Label
+    Friend WithEvents Panel103 As Panel
+    Friend WithEvents Txt_KKui4_L As TextBox
+    Friend WithEvents Cmb_KKui34_t As ComboBox
+    Friend WithEvents Cmb_KKui34_D As ComboBox
+    Friend WithEvents Txt_KKui34_t As TextBox
+    Friend WithEvents Cmb_KKui34_Type As ComboBox
+    Friend WithEvents Txt_KKui34_D As TextBox
+    Friend WithEvents Txt_KKui3_L As TextBox
+    Friend WithEvents Btn_KKui34_Katalog As CheckBox
+    Friend WithEvents Label226 As Label
+    Friend WithEvents Panel102 As Panel
+    Friend WithEvents Cmb_KKui12_t As ComboBox
+    Friend WithEvents Cmb_KKui12_D As ComboBox
+    Friend WithEvents Txt_KKui2_L As TextBox
+End Class

@@ -1,0 +1,59 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_HHari1_t1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_HHari1_t2 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_HHari1_B As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_KadoHari As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Txt_KadoHari1_r As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_KadoHari1_t As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_KadoHari1_B As System.Windows.Forms.TextBox
+    Friend WithEvents Cmb_KadoHari1_Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt_KadoHari1_H As System.Windows.Forms.TextBox
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_KadoHari2_r As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_KadoHari2_t As System.Windows.Forms.TextBox
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Txt_KadoHari2_B As System.Windows.Forms.TextBox
+    Friend WithEvents Cmb_KadoHari2_Type As System.Windows.Forms.ComboBox
+    Friend WithEvents Txt_KadoHari2_H As System.Windows.Forms.TextBox
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Label110 As System.Windows.Forms.Label
+    Friend WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents Label148 As System.Windows.Forms.Label
+    Friend WithEvents TextBox47 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox48 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox7 As System.Windows.Forms.CheckBox
+    Friend WithEvents TextBox49 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox9 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox51 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox52 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox53 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox54 As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label149 As System.Windows.Forms.Label
+    Friend WithEvents TextBox55 As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBox10 As System.Windows.Forms.ComboBox
+    Friend WithEvents TextBox56 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox57 As System.Windows.Forms.TextBox
+    Friend WithEvents Pic_Hari As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_Sntn As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Sji_Sntn As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_PicSoku_Right As System.Windows.Forms.Button
+    Friend WithEvents Btn_PicSoku_Left As System.Windows.Forms.Button
+    Friend WithEvents Cmb_Pic_Soku As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+
+End Class
