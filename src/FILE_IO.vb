@@ -25,6 +25,22 @@ Module FILE_IO
     End Structure
 
     ''' <summary>
+    ''' FState.Cal: NONE before any run; -1 once the input changed.
+    ''' </summary>
+    Public Enum CalModeFlg
+        NONE = 0
+    End Enum
+
+    ''' <summary>
+    ''' The value formatted with fmt ("." as decimal point), right-justified in exactly width
+    ''' characters, so the reader can cut the fields back out by column.
+    ''' </summary>
+    Function ValToStr(ByVal value As Object, ByVal fmt As String, ByVal width As Integer) As String
+        Dim s As String = CDbl(value).ToString(fmt, System.Globalization.CultureInfo.InvariantCulture)
+        Return Left(s, width).PadLeft(width)
+    End Function
+
+    ''' <summary>
     ''' ThisApp and ThisKey are the application and section names for GetSetting and SaveSetting,
     ''' which store under HKEY_CURRENT_USER\Software\VB and VBA Program Settings. Renaming either
     ''' leaves an existing recent-file list under the old name.

@@ -316,14 +316,14 @@ Partial Public Class frmMain
             Next i
 
             ReDim GcImg(2)
-            GcImg(0) = New Bitmap(MRP_GATE_PATH & "\G_Bar.gif")
-            GcImg(1) = New Bitmap(MRP_GATE_PATH & "\G_ON.gif")
-            GcImg(2) = New Bitmap(MRP_GATE_PATH & "\G_Bar.gif")
+            GcImg(0) = New Bitmap(IO.File.OpenRead(MRP_GATE_PATH & "\G_Bar.gif"))
+            GcImg(1) = New Bitmap(IO.File.OpenRead(MRP_GATE_PATH & "\G_ON.gif"))
+            GcImg(2) = New Bitmap(IO.File.OpenRead(MRP_GATE_PATH & "\G_Bar.gif"))
 
             ReDim GcImg2(2)
-            GcImg2(0) = New Bitmap(MRP_GATE_PATH & "\chk_off.PNG")
-            GcImg2(1) = New Bitmap(MRP_GATE_PATH & "\chk_on.PNG")
-            GcImg2(2) = New Bitmap(MRP_GATE_PATH & "\chk_off.PNG")
+            GcImg2(0) = New Bitmap(IO.File.OpenRead(MRP_GATE_PATH & "\chk_off.PNG"))
+            GcImg2(1) = New Bitmap(IO.File.OpenRead(MRP_GATE_PATH & "\chk_on.PNG"))
+            GcImg2(2) = New Bitmap(IO.File.OpenRead(MRP_GATE_PATH & "\chk_off.PNG"))
 
             '=======================================================================================
             '　形鋼入力データ初期設定

@@ -671,4 +671,14 @@ Partial Public Class frmMain
 		' The edit-data call comes after every cell is written, matching the other grid loaders.
 		Grid.Set_GridofCellEditData()
 	End Sub
+	Private Sub Set_Grid_Combi(ByVal Grid As AEC_GRID)
+	End Sub
+	Private Sub Set_Grid_Wave(ByVal Grid As AEC_GRID)
+	End Sub
+	Private Sub Set_Grid_Fsk_Genkyo(ByVal Grid As AEC_GRID)
+	End Sub
+	Private Sub Set_Grid_Fsk_Taiyo(ByVal Grid As AEC_GRID)
+	End Sub
+	Private Sub Set_Grid_Doso(ByVal Grid As AEC_GRID)
+	End Sub
 End Class

@@ -290,7 +290,7 @@ Partial Public Class frmMain
                             Else
                                 Grid1.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid1.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid1.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 1
                         ' BziFlg 0 and 1 are the only values given a label; anything else leaves
@@ -325,7 +325,7 @@ Partial Public Class frmMain
                             Else
                                 Grid1.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid1.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid1.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 7
                         If Grid1.Columns(COLUMN1).Visible Then
@@ -334,7 +334,7 @@ Partial Public Class frmMain
                             Else
                                 Grid1.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid1.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid1.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 8
                         If Grid1.Columns(COLUMN1).Visible Then
@@ -343,7 +343,7 @@ Partial Public Class frmMain
                             Else
                                 Grid1.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid1.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid1.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 9
                         If Grid1.Columns(COLUMN1).Visible Then
@@ -352,7 +352,7 @@ Partial Public Class frmMain
                             Else
                                 Grid1.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid1.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid1.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                 End Select
             Next
@@ -377,7 +377,7 @@ Partial Public Class frmMain
                             Else
                                 Grid2.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid2.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid2.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 1
                         If Hgai.V(NODE1).BziFlg = 0 Then
@@ -410,7 +410,7 @@ Partial Public Class frmMain
                             Else
                                 Grid2.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid2.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid2.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 7
                         If Grid2.Columns(COLUMN1).Visible Then
@@ -419,7 +419,7 @@ Partial Public Class frmMain
                             Else
                                 Grid2.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid2.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid2.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 8
                         If Grid2.Columns(COLUMN1).Visible Then
@@ -428,7 +428,7 @@ Partial Public Class frmMain
                             Else
                                 Grid2.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid2.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid2.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                     Case 9
                         If Grid2.Columns(COLUMN1).Visible Then
@@ -437,7 +437,7 @@ Partial Public Class frmMain
                             Else
                                 Grid2.ImgValue(NODE1, COLUMN1) = True
                             End If
-                            Grid2.GARDENIA_Set_Image(NODE1, COLUMN1)
+                            Grid2.AEC_Set_Image(NODE1, COLUMN1)
                         End If
                 End Select
             Next

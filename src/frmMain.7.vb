@@ -305,7 +305,7 @@ Partial Public Class frmMain
 				Grid1.Rows(i).Cells(j).Value = ""
 			Next
 		Next
-		Grid1.GARDENIA_RowCount = FskKui.GenNum
+		Grid1.AEC_RowCount = FskKui.GenNum
 		Grid1.Set_GridofCellEditData()
 
 		For i = 0 To FskKui.TaiNum - 1
@@ -325,7 +325,7 @@ Partial Public Class frmMain
 				Grid2.Rows(i).Cells(j).Value = ""
 			Next
 		Next
-		Grid2.GARDENIA_RowCount = FskKui.TaiNum
+		Grid2.AEC_RowCount = FskKui.TaiNum
 		Grid2.Set_GridofCellEditData()
 
 	End Sub
@@ -406,7 +406,7 @@ Partial Public Class frmMain
 				Grid.Rows(i).Cells(j).Value = ""
 			Next
 		Next
-		Grid.GARDENIA_RowCount = jib.ns
+		Grid.AEC_RowCount = jib.ns
 		Grid.Set_GridofCellEditData()
 
 	End Sub
