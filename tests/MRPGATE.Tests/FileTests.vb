@@ -1,0 +1,40 @@
+Imports MRP_GATE
+
+<Collection("App")>
+Public Class FileTests
+
+    <Fact>
+    Public Sub OutFileThenOpenFile_GivesTheSameData()
+        App.MainForm()
+        Try
+            RoundTrip()
+        Finally
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
+    Private Sub RoundTrip()
+        FILE_IO.Mrp_init()
+        include.Khn.Title = "桟橋 A-1"
+        include.Khn.Sl = 123456.789
+        include.Khn.Choi(1) = -1.5
+        include.CJ.KjFlag(3, 0) = 1
+        include.CJ.KjFlag(3, 1) = "Case4 常時"
+        include.CJ.KjFlag(3, 2) = 2
+        include.CJ.KjFlag(3, 13) = 1
+        FILE_IO.OutFile_mrp("RoundTrip1.gtp", 1)
+
+        FILE_IO.Mrp_init()
+        FILE_IO.OpenFile_mrp(CurDir() & "\RoundTrip1.gtp")
+        FILE_IO.OutFile_mrp("RoundTrip2.gtp", 1)
+
+        Assert.Equal("桟橋 A-1", include.Khn.Title)
+        Assert.Equal(123456.789, include.Khn.Sl)
+        Assert.Equal(-1.5, include.Khn.Choi(1))
+        Assert.Equal("Case4 常時", include.CJ.KjFlag(3, 1))
+        Assert.Equal(2, CInt(include.CJ.KjFlag(3, 2)))
+        Assert.Equal(1, CInt(include.CJ.KjFlag(3, 13)))
+        Assert.Equal(File.ReadAllBytes("RoundTrip1.gtp"), File.ReadAllBytes("RoundTrip2.gtp"))
+    End Sub
+
+End Class
