@@ -671,14 +671,248 @@ Partial Public Class frmMain
 		' The edit-data call comes after every cell is written, matching the other grid loaders.
 		Grid.Set_GridofCellEditData()
 	End Sub
+	'*****************************************************
+	'　計算条件の組み合わせ一覧のグリッド設定
+	'*****************************************************
 	Private Sub Set_Grid_Combi(ByVal Grid As AEC_GRID)
+		'
+		'　グリッド設定(組み合わせ)
+		'
+		'各種プロパティ設定
+		Grid.SelectionMode = DataGridViewSelectionMode.CellSelect		'セル選択
+		Grid.Set_GridofRowCount_TxtAll(14) 					'グリッドの列数設定
+		'
+		'   検討(チェックボックス)
+		'   名称(テキストボックス)
+		'   常時・異常時・H.W.L・L.W.L・任意潮位・波力・風荷重・流体力・牽引力・接岸力・連絡橋 風荷重・他外力(チェックボックス)
+		'
+		Dim ic As Integer
+		For ic = 0 To Grid.ColumnCount - 1
+			Select Case ic
+					'チェックボックス
+				Case 0, 2 To Grid.ColumnCount - 1
+					Grid.Set_GridofCol_Image(ic, GcImg(0))
+			End Select
+		Next
+		'
+		'　画像プロパティの設定
+		For ic = 0 To Grid.ColumnCount - 1
+			Grid.Img_Val_False(ic) = GcImg(0)
+			Grid.Img_Val_True(ic) = GcImg(1)
+			Grid.Img_Enb_False(ic) = GcImg(2)
+		Next
+		'
+		Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing					'列の高さを変更するときの動作を指定してください（不可）
+		Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter					'列ヘッダーテキストの表示位置
+		Grid.BorderStyle = BorderStyle.None								'枠線スタイル
+		Grid.RowHeadersVisible = False									'行ヘッダー非表示(Case1～10はパネル)
+		Grid.ColumnHeadersHeight = 85									'列ヘッダーの高さ
+		Grid.RowCount = MAXKNTNUM
+		'
+		'   幅・高さ計算初期値設定
+		'
+		Dim sw As Single = Grid.ColumnHeadersHeight		'列ヘッダー部の高さ
+		Dim sh As Single = 0							'行ヘッダー部の幅
+		'   列幅
+		For ic = 0 To Grid.ColumnCount - 1
+			If ic = 1 Then
+				Grid.Columns(ic).Width = 142							'幅
+				Grid.Columns(ic).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+			ElseIf ic = Grid.ColumnCount - 1 Then
+				Grid.Columns(ic).Width = 42							'幅
+				Grid.Columns(ic).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+			Else
+				Grid.Columns(ic).Width = 41							'幅
+				Grid.Columns(ic).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+			End If
+			sh = sh + Grid.Columns(ic).Width
+		Next
+		'
+		For ic = 0 To Grid.Rows.Count - 1
+			Grid.Rows(ic).Height = 22
+			sw = sw + Grid.Rows(ic).Height
+		Next
+		'
+		Grid.Columns(0).HeaderCell.Value = "検討"
+		Grid.Columns(1).HeaderCell.Value = "名称"
+		Grid.Columns(2).HeaderCell.Value = "常時"
+		Grid.Columns(3).HeaderCell.Value = "異常時"
+		Grid.Columns(4).HeaderCell.Value = "H.W.L"
+		Grid.Columns(5).HeaderCell.Value = "L.W.L"
+		Grid.Columns(6).HeaderCell.Value = "任意潮位"
+		Grid.Columns(7).HeaderCell.Value = "波力"
+		Grid.Columns(8).HeaderCell.Value = "風荷重"
+		Grid.Columns(9).HeaderCell.Value = "流体力"
+		Grid.Columns(10).HeaderCell.Value = "牽引力"
+		Grid.Columns(11).HeaderCell.Value = "接岸力"
+		Grid.Columns(12).HeaderCell.Value = "連絡橋 風荷重"
+		Grid.Columns(13).HeaderCell.Value = "他外力"
+		'
+		Grid.AEC_HelpMsgCtl = tssl1
+		Grid.AEC_HelpMsgFlag = True
+
+		Grid.Width = CInt(sh)
+		Grid.Height = CInt(sw)
+		'
+		Grid.AEC_SelectCellColor_Flg = True
+		Grid.AEC_Img_Enb_Change = 1
+		'
+		Grid.Set_GridofCellEditData()
+		'
+		Grid.CurrentCell = Grid(1, 0)	'名称列をカレントセルに設定
+		Grid.CurrentCell.Selected = False
 	End Sub
+	'*****************************************************
+	'　設計波高のグリッド設定
+	'*****************************************************
 	Private Sub Set_Grid_Wave(ByVal Grid As AEC_GRID)
+		'
+		'　グリッド設定(設計波高 H.W.L|L.W.L|任意潮位)
+		'
+		Grid.SelectionMode = DataGridViewSelectionMode.CellSelect		'セル選択
+		Grid.Set_GridofRowCount_TxtAll(1) 					'グリッドの列数設定
+		Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing					'列の高さを変更するときの動作を指定してください（不可）
+		Grid.BorderStyle = BorderStyle.None								'枠線スタイル
+		Grid.RowHeadersWidth = 78										'行ヘッダーの幅(潮位の表示パネル)
+		Grid.ColumnHeadersHeight = 48									'列ヘッダーの高さ
+		Grid.RowCount = 3
+		'
+		Grid.Columns(0).Width = 79
+		Grid.Columns(0).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+		Grid.Columns(0).HeaderCell.Value = "設計波高(m)"
+		Dim ic As Integer
+		Dim sw As Single = Grid.ColumnHeadersHeight		'列ヘッダー部の高さ
+		For ic = 0 To Grid.Rows.Count - 1
+			Grid.Rows(ic).Height = 21
+			sw = sw + Grid.Rows(ic).Height
+		Next
+		Grid.Width = Grid.RowHeadersWidth + Grid.Columns(0).Width
+		Grid.Height = CInt(sw)
+		'
+		Grid.Set_KetaMoji(0, "##0.000", True)
+		Grid.AEC_HelpMsgCtl = tssl1
+		Grid.AEC_HelpMsgFlag = True
+		Grid.Set_GridofCellEditData()
 	End Sub
+	'*****************************************************
+	'　腐食(現況)のグリッド設定
+	'*****************************************************
 	Private Sub Set_Grid_Fsk_Genkyo(ByVal Grid As AEC_GRID)
+		'
+		'　グリッド設定(範囲上限標高|腐食量)
+		'
+		Grid.SelectionMode = DataGridViewSelectionMode.CellSelect		'セル選択
+		Grid.Set_GridofRowCount_TxtAll(2) 					'グリッドの列数設定
+		Grid.Columns(0).HeaderCell.Value = "範囲上限標高(m)"
+		Grid.Columns(1).HeaderCell.Value = "腐食量(mm)"
+		Call Set_Grid_Fsk_Size(Grid)
+		'
+		Grid.Set_KetaMoji(0, "#0.000", True)
+		Grid.Set_KetaMoji(1, "#0.000", True)
+		Grid.Set_GridofCellEditData()
 	End Sub
+	'*****************************************************
+	'　腐食(耐用期間)のグリッド設定
+	'*****************************************************
 	Private Sub Set_Grid_Fsk_Taiyo(ByVal Grid As AEC_GRID)
+		'
+		'　グリッド設定(範囲上限標高|腐食速度|防食方法)
+		'
+		Grid.SelectionMode = DataGridViewSelectionMode.CellSelect		'セル選択
+		Grid.Set_GridofRowCount_TxtAll(3) 					'グリッドの列数設定
+		Grid.Set_GridofCol_ComboBox(2, "防食なし|電気防食")
+		Grid.Columns(0).HeaderCell.Value = "範囲上限標高(m)"
+		Grid.Columns(1).HeaderCell.Value = "腐食速度(mm/年)"
+		Grid.Columns(2).HeaderCell.Value = "防食方法"
+		Call Set_Grid_Fsk_Size(Grid)
+		'
+		Grid.Set_KetaMoji(0, "#0.000", True)
+		Grid.Set_KetaMoji(1, "#0.000", True)
+		Grid.Set_GridofCellEditData()
 	End Sub
+	'   腐食グリッド共通の大きさ(6行・行番号・列幅78、最終列79)
+	Private Sub Set_Grid_Fsk_Size(ByVal Grid As AEC_GRID)
+		Dim ic As Integer
+		Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing					'列の高さを変更するときの動作を指定してください（不可）
+		Grid.BorderStyle = BorderStyle.None								'枠線スタイル
+		Grid.RowHeadersWidth = 59										'行ヘッダーの幅
+		Grid.ColumnHeadersHeight = 48									'列ヘッダーの高さ
+		Grid.RowCount = 6
+		Dim sw As Single = Grid.ColumnHeadersHeight		'列ヘッダー部の高さ
+		Dim sh As Single = Grid.RowHeadersWidth			'行ヘッダー部の幅
+		For ic = 0 To Grid.ColumnCount - 1
+			If ic = Grid.ColumnCount - 1 Then Grid.Columns(ic).Width = 79 Else Grid.Columns(ic).Width = 78
+			Grid.Columns(ic).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+			sh = sh + Grid.Columns(ic).Width
+		Next
+		For ic = 0 To Grid.Rows.Count - 1
+			Grid.Rows(ic).Height = 18
+			sw = sw + Grid.Rows(ic).Height
+		Next
+		Grid.Width = CInt(sh)
+		Grid.Height = CInt(sw)
+		Grid.AEC_HelpMsgCtl = tssl1
+		Grid.AEC_HelpMsgFlag = True
+	End Sub
+	'*****************************************************
+	'　土層のグリッド設定
+	'*****************************************************
 	Private Sub Set_Grid_Doso(ByVal Grid As AEC_GRID)
+		'
+		'　グリッド設定(土層 最大16層)
+		'
+		Grid.SelectionMode = DataGridViewSelectionMode.CellSelect		'セル選択
+		Grid.Set_GridofRowCount_TxtAll(8) 					'グリッドの列数設定
+		'
+		'   層上限の標高(m)・粘着力 Co・粘着勾配 K(テキストボックス)
+		'   支持力(コンボボックス:支持力○|支持力×|支持地盤)
+		'   Kh値の計算方法(コンボボックス:1～7)
+		'   N値・地盤反力係数 Kh・変形係数 E0(テキストボックス)
+		'
+		Grid.Set_GridofCol_ComboBox(3, "支持力○|支持力×|支持地盤")
+		Grid.Set_GridofCol_ComboBox(4, "1|2|3|4|5|6|7")
+		Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing					'列の高さを変更するときの動作を指定してください（不可）
+		Grid.BorderStyle = BorderStyle.None								'枠線スタイル
+		Grid.RowHeadersWidth = 62										'行ヘッダーの幅
+		Grid.ColumnHeadersHeight = 59									'列ヘッダーの高さ
+		Grid.RowCount = 16
+		'
+		Dim ic As Integer
+		Dim sw As Single = Grid.ColumnHeadersHeight		'列ヘッダー部の高さ
+		Dim sh As Single = Grid.RowHeadersWidth			'行ヘッダー部の幅
+		For ic = 0 To Grid.ColumnCount - 1
+			If ic = Grid.ColumnCount - 1 Then Grid.Columns(ic).Width = 79 Else Grid.Columns(ic).Width = 78
+			If ic = 3 Or ic = 4 Then
+				Grid.Columns(ic).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+			Else
+				Grid.Columns(ic).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+			End If
+			sh = sh + Grid.Columns(ic).Width
+		Next
+		For ic = 0 To Grid.Rows.Count - 1
+			Grid.Rows(ic).Height = 17
+			sw = sw + Grid.Rows(ic).Height
+		Next
+		Grid.Width = CInt(sh)
+		Grid.Height = CInt(sw)
+		'
+		Grid.Columns(0).HeaderCell.Value = "層上限の標高(m)"
+		Grid.Columns(1).HeaderCell.Value = "粘着力 Co"
+		Grid.Columns(2).HeaderCell.Value = "粘着勾配 K"
+		Grid.Columns(3).HeaderCell.Value = "支持力"
+		Grid.Columns(4).HeaderCell.Value = "Kh値の計算方法"
+		Grid.Columns(5).HeaderCell.Value = "N値"
+		Grid.Columns(6).HeaderCell.Value = "地盤反力係数 Kh"
+		Grid.Columns(7).HeaderCell.Value = "変形係数 E0"
+		'
+		Grid.Set_KetaMoji(0, "##0.000", True)
+		Grid.Set_KetaMoji(1, "##0.000", True)
+		Grid.Set_KetaMoji(2, "##0.000", True)
+		Grid.Set_KetaMoji(5, "##0.0", True)
+		Grid.Set_KetaMoji(6, "##0.0", True)
+		Grid.Set_KetaMoji(7, "##0.0", True)
+		Grid.AEC_HelpMsgCtl = tssl1
+		Grid.AEC_HelpMsgFlag = True
+		Grid.Set_GridofCellEditData()
 	End Sub
 End Class

@@ -174,6 +174,25 @@ Namespace AEC.Grid
             MyBase.OnCellEndEdit(e)
         End Sub
 
+        ''' <summary>Draws the text of text cells and row headers itself: Mono leaves it out when the
+        ''' row is lower than the font's line (the grids' rows are 17 to 21 pixels).</summary>
+        Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+            MyBase.OnCellPainting(e)
+            If e.Handled OrElse e.RowIndex < 0 OrElse Not TypeOf e.FormattedValue Is String Then Exit Sub
+            If e.ColumnIndex >= 0 AndAlso Not TypeOf Columns(e.ColumnIndex) Is DataGridViewTextBoxColumn Then Exit Sub
+            e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+            Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoPrefix
+            Select Case e.CellStyle.Alignment
+                Case DataGridViewContentAlignment.TopRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.BottomRight
+                    flags = flags Or TextFormatFlags.Right
+                Case DataGridViewContentAlignment.TopCenter, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.BottomCenter
+                    flags = flags Or TextFormatFlags.HorizontalCenter
+            End Select
+            Dim fore As Color = If((e.State And DataGridViewElementStates.Selected) <> 0 AndAlso e.ColumnIndex >= 0, e.CellStyle.SelectionForeColor, e.CellStyle.ForeColor)
+            TextRenderer.DrawText(e.Graphics, CStr(e.FormattedValue), e.CellStyle.Font, e.CellBounds, fore, flags)
+            e.Handled = True
+        End Sub
+
         ''' <summary>Sets a cell's text (row first); an image cell takes "True" or "False" as its check.</summary>
         Public Sub Set_CellTVal(ByVal row As Integer, ByVal col As Integer, ByVal text As String)
             If row < 0 OrElse row >= RowCount OrElse col < 0 OrElse col >= ColumnCount Then Exit Sub
