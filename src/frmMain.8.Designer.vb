@@ -977,7 +977,9 @@ Partial Class frmMain
         'frmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 15.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        ' Laid out in pixels: the form is held at 960 x 720 and the grids are sized in code, so
+        ' scaling to a fallback font's size would push the designer's controls out of both.
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(2472, 1062)
         Me.Controls.Add(Me.Tab_C004)
         Me.Controls.Add(Me.Tab_C000)

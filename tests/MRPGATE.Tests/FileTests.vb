@@ -14,7 +14,7 @@ Public Class FileTests
     End Sub
 
     Private Sub RoundTrip()
-        FILE_IO.Mrp_init()
+        FILE_IO.FileNew()
         include.Khn.Title = "桟橋 A-1"
         include.Khn.Sl = 123456.789
         include.Khn.Choi(1) = -1.5
