@@ -76,6 +76,8 @@ Public Class frmError
     End Sub
 
     Private Sub CB_Exit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CB_Exit.Click
+        ' Closed first, so the modal loop ends and gives the main window back before the dispose.
+        Me.Close()
         MyBase.Dispose()
     End Sub
 

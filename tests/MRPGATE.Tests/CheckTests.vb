@@ -1,0 +1,48 @@
+Imports MRP_GATE
+
+<Collection("App")>
+Public Class CheckTests
+
+    <Fact>
+    Public Sub CalRun_WithNoDirection_ShowsFirstFaultAndGivesTheMainWindowBack()
+        Dim f As frmMain = App.MainForm()
+        FILE_IO.FileNew()
+        Dim shown As String = Nothing
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each box As Form In Application.OpenForms
+                                   Dim err As frmError = TryCast(box, frmError)
+                                   If err IsNot Nothing AndAlso err.Visible Then
+                                       t.Stop()
+                                       shown = err.Txt_ErrNum.Text & " " & err.Lbl_gm.Text
+                                       err.CB_Exit.PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        f.MenuItem_CalRun.PerformClick()
+        t.Stop()
+        Assert.Equal("GMPE0000 【基本条件】" & vbCr & "検討方向にチェックを入れてください", shown)
+        Assert.True(f.Enabled)
+        Assert.False(File.Exists("MRP_GATE.CAL"))
+    End Sub
+
+    <Fact>
+    Public Sub ChkData_PerPileSoil_NamesThePileWhoseHeadIsBelowTheSeabed()
+        App.MainForm()
+        Try
+            FILE_IO.FileNew()
+            include.Khn.ChkDirectFlg(0) = 1
+            include.DOS.JibFlg = 1
+            include.Khn.Hari_H(1) = -5
+            include.DOS.Kjib(2).hh(0) = -4
+            Assert.Equal(1, ChkData.Chk_Data())
+            Assert.Equal(1, include.ErNumber)
+            Assert.Contains("杭No3の杭頭位置", include.ErMsgMoji)
+        Finally
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
+End Class
