@@ -37,4 +37,23 @@ Public Class FileTests
         Assert.Equal(File.ReadAllBytes("RoundTrip1.gtp"), File.ReadAllBytes("RoundTrip2.gtp"))
     End Sub
 
+    <Fact>
+    Public Sub OpenedFiles_ListMostRecentFirstWithoutRepeats()
+        App.MainForm()
+        Dim a As String = CurDir() & "\RecentA.gtp"
+        Dim b As String = CurDir() & "\RecentB.gtp"
+        Try
+            FILE_IO.OutFile_mrp(a, 1)
+            FILE_IO.OutFile_mrp(b, 1)
+            FILE_IO.File_Open(1, a)
+            FILE_IO.File_Open(1, b)
+            FILE_IO.File_Open(1, a)
+            Assert.Equal(a, FILE_IO.RecentFile(1).Text)
+            Assert.Equal(b, FILE_IO.RecentFile(2).Text)
+            Assert.NotEqual(a, FILE_IO.RecentFile(3).Text)
+        Finally
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
 End Class
