@@ -14,18 +14,15 @@ Module App
     End Function
 
     ''' <summary>
-    ''' Runs act, answering the first message box it shows with its default button; returns the
-    ''' box's text, or Nothing when none was shown.
+    ''' Runs act, handing the first dialog it shows to answer once the dialog is up (answer says
+    ''' whether the form was the one it waits for).
     ''' </summary>
-    Function AnswerMessage(ByVal act As Action) As String
-        Dim text As String = Nothing
+    Sub Answer(ByVal act As Action, ByVal answer As Func(Of Form, Boolean))
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
                                For Each box As Form In Application.OpenForms
-                                   If box.GetType().Name = "MessageBoxForm" Then
+                                   If box.Visible AndAlso answer(box) Then
                                        t.Stop()
-                                       text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
-                                       box.Close()
                                        Exit For
                                    End If
                                Next
@@ -33,6 +30,20 @@ Module App
         t.Start()
         act()
         t.Stop()
+    End Sub
+
+    ''' <summary>
+    ''' Runs act, closing the first message box it shows; returns the box's text, or Nothing when
+    ''' none was shown.
+    ''' </summary>
+    Function AnswerMessage(ByVal act As Action) As String
+        Dim text As String = Nothing
+        Answer(act, Function(box)
+                        If box.GetType().Name <> "MessageBoxForm" Then Return False
+                        text = CStr(box.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box))
+                        box.Close()
+                        Return True
+                    End Function)
         Return text
     End Function
 

@@ -8,21 +8,14 @@ Public Class CheckTests
         Dim f As frmMain = App.MainForm()
         FILE_IO.FileNew()
         Dim shown As String = Nothing
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each box As Form In Application.OpenForms
-                                   Dim err As frmError = TryCast(box, frmError)
-                                   If err IsNot Nothing AndAlso err.Visible Then
-                                       t.Stop()
-                                       shown = err.Txt_ErrNum.Text & " " & err.Lbl_gm.Text
-                                       err.CB_Exit.PerformClick()
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        f.MenuItem_CalRun.PerformClick()
-        t.Stop()
+        App.Answer(Sub() f.MenuItem_CalRun.PerformClick(),
+                   Function(box)
+                       Dim err As frmError = TryCast(box, frmError)
+                       If err Is Nothing Then Return False
+                       shown = err.Txt_ErrNum.Text & " " & err.Lbl_gm.Text
+                       err.CB_Exit.PerformClick()
+                       Return True
+                   End Function)
         Assert.Equal("GMPE0000 【基本条件】" & vbCr & "検討方向にチェックを入れてください", shown)
         Assert.True(f.Enabled)
         Assert.False(File.Exists("MRP_GATE.CAL"))

@@ -56,4 +56,27 @@ Public Class FileTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SaveCheck_ChangedData_AsksAndFollowsTheAnswer()
+        App.MainForm()
+        Try
+            FILE_IO.FState.Dirty = -1
+            Assert.Equal(1, SaveCheckAnswered(Sub(d) d.CB_NoSave.PerformClick()))
+            Assert.Equal(2, SaveCheckAnswered(Sub(d) d.Close()))
+        Finally
+            FILE_IO.FState.Dirty = 0
+        End Try
+    End Sub
+
+    Private Function SaveCheckAnswered(ByVal answer As Action(Of frmSaveChk)) As Integer
+        Dim result As Integer
+        App.Answer(Sub() result = FILE_IO.SaveCheck(),
+                   Function(box)
+                       If Not TypeOf box Is frmSaveChk Then Return False
+                       answer(DirectCast(box, frmSaveChk))
+                       Return True
+                   End Function)
+        Return result
+    End Function
+
 End Class
