@@ -905,13 +905,13 @@ Module Dsp_Msk
         Ukiln.nl = 0
 
         Ukizh.x(Ukizh.np) = -Khn.Sl * 0.5
-        Ukizh.y(Ukizh.np) = Choi - Khn.Sk      '始点 X.Y座標 
+        Ukizh.y(Ukizh.np) = Choi - Khn.Kisui      '始点 X.Y座標 
         Ukizh.np += 1
 
         ' Point 0 (bottom left) and point 1 (top left) carry the level labels.
         ukizh_np(0) = Ukizh.np - 1          '寸法打ち用
         Ukizh.x(Ukizh.np) = -Khn.Sl * 0.5
-        Ukizh.y(Ukizh.np) = Choi + Khn.Kisui   '次の点 X.Y座標 
+        Ukizh.y(Ukizh.np) = Choi + Khn.Sk   '次の点 X.Y座標 
         Ukizh.np += 1
 
         ukizh_np(1) = Ukizh.np - 1          '寸法打ち用
@@ -922,7 +922,7 @@ Module Dsp_Msk
         Ukiln.nl += 1               '境界数
 
         Ukizh.x(Ukizh.np) = Khn.Sl * 0.5
-        Ukizh.y(Ukizh.np) = Choi + Khn.Kisui    '次の点 X.Y座標 
+        Ukizh.y(Ukizh.np) = Choi + Khn.Sk    '次の点 X.Y座標 
         Ukizh.np += 1
         Ukiln.ps(Ukiln.nl) = 1          '始点番号
         Ukiln.pe(Ukiln.nl) = 2          '終点番号
@@ -931,7 +931,7 @@ Module Dsp_Msk
         Ukiln.nl += 1               '境界数
 
         Ukizh.x(Ukizh.np) = Khn.Sl * 0.5
-        Ukizh.y(Ukizh.np) = Choi - Khn.Sk     '次の点 X.Y座標 
+        Ukizh.y(Ukizh.np) = Choi - Khn.Kisui     '次の点 X.Y座標 
         Ukizh.np += 1
         Ukiln.ps(Ukiln.nl) = 2          '始点番号
         Ukiln.pe(Ukiln.nl) = 3          '終点番号

@@ -615,9 +615,7 @@ Module FILE_IO
                             "TIMEDATE", False, System.Text.Encoding.GetEncoding("Shift-JIS"))
 
                 sw.WriteLine(Format(Now, "yy/MM/dd"))
-                ' "hh" is the 12-hour clock with no AM/PM marker, so 14:05:09 is written as
-                ' 02:05:09.
-                sw.WriteLine(Format(Now, "hh:mm:ss"))
+                sw.WriteLine(Format(Now, "HH:mm:ss"))
 
                 'ファイルを閉じる
                 sw.Close()

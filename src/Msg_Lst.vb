@@ -14,12 +14,13 @@ Module Msg_Lst
     Public HlpErrNm(25) As String
 
     ''' <summary>
-    ''' The screens' help pages: Bt_Help0103 opens help\Help0103.html.
+    ''' The screens' help pages: Bt_Help0103 opens help\Help0103.html. The page paths are quoted
+    ''' and built with the system's separator, so they reach the help program whole.
     ''' </summary>
     Sub Set_HelpName()
         For kk As Integer = 0 To 5
             For ff As Integer = 0 To 4
-                HlpNm(kk, ff) = MRP_GATE_PATH & "\help\Help" & Format(kk, "00") & Format(ff, "00") & ".html"
+                HlpNm(kk, ff) = HelpPage("Help" & Format(kk, "00") & Format(ff, "00") & ".html")
             Next
         Next
     End Sub
@@ -29,9 +30,13 @@ Module Msg_Lst
     ''' </summary>
     Sub Set_HelpErrName()
         For n As Integer = 0 To HlpErrNm.Length - 1
-            HlpErrNm(n) = MRP_GATE_PATH & "\help\GMPE" & Format(n, "0000") & ".html"
+            HlpErrNm(n) = HelpPage("GMPE" & Format(n, "0000") & ".html")
         Next
     End Sub
+
+    Private Function HelpPage(ByVal name As String) As String
+        Return """" & System.IO.Path.Combine(MRP_GATE_PATH, "help", name) & """"
+    End Function
 
     ''' <summary>
     ''' The program that the registry's file associations give for the file's extension, "" when

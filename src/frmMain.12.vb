@@ -322,6 +322,13 @@ Partial Public Class frmMain
     End Sub
 
 
+    Private Sub Pic_Msk_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Pic_Msk.MouseEnter
+
+        ' Mono sends the wheel to the focused control: focus the drawing so that it zooms.
+        Pic_Msk.Focus()
+
+    End Sub
+
     Private Sub Pic_Msk_MouseWheel(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Pic_Msk.MouseWheel
 
         ' Wheel up zooms in around the cursor; wheel down zooms out.

@@ -475,7 +475,7 @@ Partial Class frmMain
         '
         Me.Label7.Location = New System.Drawing.Point(21, 66)
         Me.Label7.Name = "Label7"
-        Me.Label7.Size = New System.Drawing.Size(100, 15)
+        Me.Label7.Size = New System.Drawing.Size(100, 18)
         Me.Label7.TabIndex = 69
         Me.Label7.Text = "任意潮位(m)"
         '
@@ -492,7 +492,7 @@ Partial Class frmMain
         '
         Me.Label188.Location = New System.Drawing.Point(21, 90)
         Me.Label188.Name = "Label188"
-        Me.Label188.Size = New System.Drawing.Size(100, 15)
+        Me.Label188.Size = New System.Drawing.Size(100, 18)
         Me.Label188.TabIndex = 66
         Me.Label188.Text = "任意潮位名称"
         '
@@ -509,7 +509,7 @@ Partial Class frmMain
         '
         Me.Label189.Location = New System.Drawing.Point(21, 42)
         Me.Label189.Name = "Label189"
-        Me.Label189.Size = New System.Drawing.Size(100, 15)
+        Me.Label189.Size = New System.Drawing.Size(100, 18)
         Me.Label189.TabIndex = 60
         Me.Label189.Text = "L.W.L.(m)"
         '
@@ -517,7 +517,7 @@ Partial Class frmMain
         '
         Me.Label190.Location = New System.Drawing.Point(21, 18)
         Me.Label190.Name = "Label190"
-        Me.Label190.Size = New System.Drawing.Size(100, 15)
+        Me.Label190.Size = New System.Drawing.Size(100, 18)
         Me.Label190.TabIndex = 59
         Me.Label190.Text = "H.W.L.(m)"
         '
@@ -823,7 +823,7 @@ Partial Class frmMain
         '
         Me.Label198.Location = New System.Drawing.Point(14, 26)
         Me.Label198.Name = "Label198"
-        Me.Label198.Size = New System.Drawing.Size(110, 15)
+        Me.Label198.Size = New System.Drawing.Size(110, 18)
         Me.Label198.TabIndex = 49
         Me.Label198.Text = "長手直角方向"
         '
@@ -840,7 +840,7 @@ Partial Class frmMain
         '
         Me.Label200.Location = New System.Drawing.Point(13, 50)
         Me.Label200.Name = "Label200"
-        Me.Label200.Size = New System.Drawing.Size(110, 15)
+        Me.Label200.Size = New System.Drawing.Size(110, 18)
         Me.Label200.TabIndex = 50
         Me.Label200.Text = "短手直角方向"
         '
@@ -930,7 +930,7 @@ Partial Class frmMain
         Me.Txt_nini.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Txt_nini.Location = New System.Drawing.Point(2, 2)
         Me.Txt_nini.Name = "Txt_nini"
-        Me.Txt_nini.Size = New System.Drawing.Size(65, 16)
+        Me.Txt_nini.Size = New System.Drawing.Size(65, 18)
         Me.Txt_nini.TabIndex = 16
         Me.Txt_nini.Text = "0.000"
         Me.Txt_nini.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -968,7 +968,7 @@ Partial Class frmMain
         Me.Txt_LWL.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Txt_LWL.Location = New System.Drawing.Point(2, 2)
         Me.Txt_LWL.Name = "Txt_LWL"
-        Me.Txt_LWL.Size = New System.Drawing.Size(65, 16)
+        Me.Txt_LWL.Size = New System.Drawing.Size(65, 18)
         Me.Txt_LWL.TabIndex = 16
         Me.Txt_LWL.Text = "0.000"
         Me.Txt_LWL.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1006,7 +1006,7 @@ Partial Class frmMain
         Me.Txt_HWL.Font = New System.Drawing.Font("ＭＳ ゴシック", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Txt_HWL.Location = New System.Drawing.Point(2, 2)
         Me.Txt_HWL.Name = "Txt_HWL"
-        Me.Txt_HWL.Size = New System.Drawing.Size(65, 16)
+        Me.Txt_HWL.Size = New System.Drawing.Size(65, 18)
         Me.Txt_HWL.TabIndex = 16
         Me.Txt_HWL.Text = "0.000"
         Me.Txt_HWL.TextAlign = System.Drawing.ContentAlignment.MiddleRight
@@ -1165,7 +1165,7 @@ Partial Class frmMain
         Me.Label215.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label215.Location = New System.Drawing.Point(14, 26)
         Me.Label215.Name = "Label215"
-        Me.Label215.Size = New System.Drawing.Size(118, 15)
+        Me.Label215.Size = New System.Drawing.Size(118, 18)
         Me.Label215.TabIndex = 49
         Me.Label215.Text = "a：船舶の長さ(m)"
         '
@@ -1183,7 +1183,7 @@ Partial Class frmMain
         Me.Label214.Font = New System.Drawing.Font("MS UI Gothic", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label214.Location = New System.Drawing.Point(42, 30)
         Me.Label214.Name = "Label214"
-        Me.Label214.Size = New System.Drawing.Size(120, 15)
+        Me.Label214.Size = New System.Drawing.Size(120, 18)
         Me.Label214.TabIndex = 53
         Me.Label214.Text = "浮体の喫水(m)"
         '
@@ -1244,7 +1244,7 @@ Partial Class frmMain
         '
         Me.Label143.Location = New System.Drawing.Point(15, 75)
         Me.Label143.Name = "Label143"
-        Me.Label143.Size = New System.Drawing.Size(140, 15)
+        Me.Label143.Size = New System.Drawing.Size(140, 18)
         Me.Label143.TabIndex = 44
         Me.Label143.Text = "抗力係数"
         '
@@ -1261,7 +1261,7 @@ Partial Class frmMain
         '
         Me.Label144.Location = New System.Drawing.Point(15, 51)
         Me.Label144.Name = "Label144"
-        Me.Label144.Size = New System.Drawing.Size(140, 15)
+        Me.Label144.Size = New System.Drawing.Size(140, 18)
         Me.Label144.TabIndex = 42
         Me.Label144.Text = "ガスト応答係数"
         '
@@ -1278,7 +1278,7 @@ Partial Class frmMain
         '
         Me.Label145.Location = New System.Drawing.Point(16, 28)
         Me.Label145.Name = "Label145"
-        Me.Label145.Size = New System.Drawing.Size(140, 15)
+        Me.Label145.Size = New System.Drawing.Size(140, 18)
         Me.Label145.TabIndex = 41
         Me.Label145.Text = "有効投影面積（m2）"
         '

@@ -58,7 +58,7 @@ Partial Class frmMain
         '
         Me.Label195.Location = New System.Drawing.Point(14, 26)
         Me.Label195.Name = "Label195"
-        Me.Label195.Size = New System.Drawing.Size(110, 15)
+        Me.Label195.Size = New System.Drawing.Size(110, 18)
         Me.Label195.TabIndex = 49
         Me.Label195.Text = "長手直角方向"
         '
@@ -75,7 +75,7 @@ Partial Class frmMain
         '
         Me.Label202.Location = New System.Drawing.Point(13, 50)
         Me.Label202.Name = "Label202"
-        Me.Label202.Size = New System.Drawing.Size(110, 15)
+        Me.Label202.Size = New System.Drawing.Size(110, 18)
         Me.Label202.TabIndex = 50
         Me.Label202.Text = "短手直角方向"
         '
@@ -109,7 +109,7 @@ Partial Class frmMain
         '
         Me.Label117.Location = New System.Drawing.Point(38, 44)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(140, 15)
+        Me.Label117.Size = New System.Drawing.Size(140, 18)
         Me.Label117.TabIndex = 36
         Me.Label117.Text = "空気の密度（kg/m3）"
         '
@@ -117,7 +117,7 @@ Partial Class frmMain
         '
         Me.Label118.Location = New System.Drawing.Point(39, 21)
         Me.Label118.Name = "Label118"
-        Me.Label118.Size = New System.Drawing.Size(140, 15)
+        Me.Label118.Size = New System.Drawing.Size(140, 18)
         Me.Label118.TabIndex = 35
         Me.Label118.Text = "設計風速（m/s）"
         '
@@ -188,7 +188,7 @@ Partial Class frmMain
         '
         Me.Label152.Location = New System.Drawing.Point(24, 27)
         Me.Label152.Name = "Label152"
-        Me.Label152.Size = New System.Drawing.Size(110, 15)
+        Me.Label152.Size = New System.Drawing.Size(110, 18)
         Me.Label152.TabIndex = 35
         Me.Label152.Text = "流速（m/s）"
         '
@@ -286,7 +286,7 @@ Partial Class frmMain
         '
         Me.Label35.Location = New System.Drawing.Point(21, 32)
         Me.Label35.Name = "Label35"
-        Me.Label35.Size = New System.Drawing.Size(100, 15)
+        Me.Label35.Size = New System.Drawing.Size(100, 18)
         Me.Label35.TabIndex = 38
         Me.Label35.Text = "牽引力(kN)"
         '
@@ -314,7 +314,7 @@ Partial Class frmMain
         '
         Me.Label90.Location = New System.Drawing.Point(21, 32)
         Me.Label90.Name = "Label90"
-        Me.Label90.Size = New System.Drawing.Size(100, 15)
+        Me.Label90.Size = New System.Drawing.Size(100, 18)
         Me.Label90.TabIndex = 38
         Me.Label90.Text = "接岸力(kN)"
         '
@@ -386,7 +386,7 @@ Partial Class frmMain
         Me.Label75.ForeColor = System.Drawing.Color.Red
         Me.Label75.Location = New System.Drawing.Point(20, 504)
         Me.Label75.Name = "Label75"
-        Me.Label75.Size = New System.Drawing.Size(745, 16)
+        Me.Label75.Size = New System.Drawing.Size(745, 18)
         Me.Label75.TabIndex = 414
         Me.Label75.Text = "(※) 作用位置の始点は、対象部材が横梁(1)の場合は杭No1頭部、横梁(2)の場合は杭No3頭部とする" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
         '

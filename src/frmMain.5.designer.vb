@@ -769,7 +769,7 @@ Partial Class frmMain
         Me.Label218.ForeColor = System.Drawing.Color.Red
         Me.Label218.Location = New System.Drawing.Point(73, 109)
         Me.Label218.Name = "Label218"
-        Me.Label218.Size = New System.Drawing.Size(279, 14)
+        Me.Label218.Size = New System.Drawing.Size(279, 18)
         Me.Label218.TabIndex = 359
         Me.Label218.Text = "(※) 0.00～1.00の範囲で入力してください"
         '
@@ -780,7 +780,7 @@ Partial Class frmMain
         Me.Label220.Location = New System.Drawing.Point(220, 75)
         Me.Label220.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label220.Name = "Label220"
-        Me.Label220.Size = New System.Drawing.Size(33, 15)
+        Me.Label220.Size = New System.Drawing.Size(33, 18)
         Me.Label220.TabIndex = 354
         Me.Label220.Text = "(※)"
         '
@@ -1084,7 +1084,7 @@ Partial Class frmMain
         Me.Lbl_Kuitou.ForeColor = System.Drawing.Color.Blue
         Me.Lbl_Kuitou.Location = New System.Drawing.Point(43, 256)
         Me.Lbl_Kuitou.Name = "Lbl_Kuitou"
-        Me.Lbl_Kuitou.Size = New System.Drawing.Size(210, 16)
+        Me.Lbl_Kuitou.Size = New System.Drawing.Size(210, 18)
         Me.Lbl_Kuitou.TabIndex = 358
         Me.Lbl_Kuitou.Text = "杭No1,2の杭頭標高(m)=***"
         '
@@ -1148,7 +1148,7 @@ Partial Class frmMain
         Me.Label55.Location = New System.Drawing.Point(36, 51)
         Me.Label55.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Label55.Name = "Label55"
-        Me.Label55.Size = New System.Drawing.Size(125, 16)
+        Me.Label55.Size = New System.Drawing.Size(125, 18)
         Me.Label55.TabIndex = 359
         Me.Label55.Text = "腐食速度(mm/年)"
         '
@@ -1158,7 +1158,7 @@ Partial Class frmMain
         Me.Lbl_Fsk_DenYukoNen.Location = New System.Drawing.Point(31, 50)
         Me.Lbl_Fsk_DenYukoNen.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Lbl_Fsk_DenYukoNen.Name = "Lbl_Fsk_DenYukoNen"
-        Me.Lbl_Fsk_DenYukoNen.Size = New System.Drawing.Size(221, 15)
+        Me.Lbl_Fsk_DenYukoNen.Size = New System.Drawing.Size(221, 18)
         Me.Lbl_Fsk_DenYukoNen.TabIndex = 353
         Me.Lbl_Fsk_DenYukoNen.Text = "電気防食有効年数(杭No1,2) (年)"
         '
@@ -1168,7 +1168,7 @@ Partial Class frmMain
         Me.Lbl_Fsk_Denbou.Location = New System.Drawing.Point(77, 75)
         Me.Lbl_Fsk_Denbou.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Lbl_Fsk_Denbou.Name = "Lbl_Fsk_Denbou"
-        Me.Lbl_Fsk_Denbou.Size = New System.Drawing.Size(147, 15)
+        Me.Lbl_Fsk_Denbou.Size = New System.Drawing.Size(147, 18)
         Me.Lbl_Fsk_Denbou.TabIndex = 352
         Me.Lbl_Fsk_Denbou.Text = "電気防食率(杭No1,2)"
         '
@@ -1188,7 +1188,7 @@ Partial Class frmMain
         Me.Lbl_Fsk_TaiyouNen.Location = New System.Drawing.Point(89, 25)
         Me.Lbl_Fsk_TaiyouNen.Margin = New System.Windows.Forms.Padding(4, 0, 4, 0)
         Me.Lbl_Fsk_TaiyouNen.Name = "Lbl_Fsk_TaiyouNen"
-        Me.Lbl_Fsk_TaiyouNen.Size = New System.Drawing.Size(164, 15)
+        Me.Lbl_Fsk_TaiyouNen.Size = New System.Drawing.Size(164, 18)
         Me.Lbl_Fsk_TaiyouNen.TabIndex = 355
         Me.Lbl_Fsk_TaiyouNen.Text = "耐用年数(杭No1,2) (年)"
         '

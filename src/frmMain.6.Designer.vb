@@ -1165,7 +1165,7 @@ Partial Class frmMain
         '
         Me.Label2.Location = New System.Drawing.Point(42, 35)
         Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(65, 15)
+        Me.Label2.Size = New System.Drawing.Size(65, 18)
         Me.Label2.TabIndex = 184
         Me.Label2.Text = "杭名称"
         '
@@ -1173,7 +1173,7 @@ Partial Class frmMain
         '
         Me.Label12.Location = New System.Drawing.Point(40, 65)
         Me.Label12.Name = "Label12"
-        Me.Label12.Size = New System.Drawing.Size(60, 15)
+        Me.Label12.Size = New System.Drawing.Size(60, 18)
         Me.Label12.TabIndex = 38
         Me.Label12.Text = "杭No1"
         '
@@ -1190,7 +1190,7 @@ Partial Class frmMain
         '
         Me.Label15.Location = New System.Drawing.Point(39, 137)
         Me.Label15.Name = "Label15"
-        Me.Label15.Size = New System.Drawing.Size(60, 15)
+        Me.Label15.Size = New System.Drawing.Size(60, 18)
         Me.Label15.TabIndex = 36
         Me.Label15.Text = "杭No4"
         '

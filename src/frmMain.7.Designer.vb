@@ -24,7 +24,7 @@ Partial Class frmMain
         '
         Me.Label27.Location = New System.Drawing.Point(40, 114)
         Me.Label27.Name = "Label27"
-        Me.Label27.Size = New System.Drawing.Size(60, 15)
+        Me.Label27.Size = New System.Drawing.Size(60, 18)
         Me.Label27.TabIndex = 35
         Me.Label27.Text = "杭No3"
         '
@@ -41,7 +41,7 @@ Partial Class frmMain
         '
         Me.Label29.Location = New System.Drawing.Point(129, 35)
         Me.Label29.Name = "Label29"
-        Me.Label29.Size = New System.Drawing.Size(70, 17)
+        Me.Label29.Size = New System.Drawing.Size(70, 18)
         Me.Label29.TabIndex = 183
         Me.Label29.Text = "分担割合"
         '
@@ -49,7 +49,7 @@ Partial Class frmMain
         '
         Me.Label30.Location = New System.Drawing.Point(40, 89)
         Me.Label30.Name = "Label30"
-        Me.Label30.Size = New System.Drawing.Size(60, 15)
+        Me.Label30.Size = New System.Drawing.Size(60, 18)
         Me.Label30.TabIndex = 40
         Me.Label30.Text = "杭No2"
         '
@@ -76,7 +76,7 @@ Partial Class frmMain
         '
         Me.Label80.Location = New System.Drawing.Point(42, 35)
         Me.Label80.Name = "Label80"
-        Me.Label80.Size = New System.Drawing.Size(65, 15)
+        Me.Label80.Size = New System.Drawing.Size(65, 18)
         Me.Label80.TabIndex = 184
         Me.Label80.Text = "杭名称"
         '
@@ -84,7 +84,7 @@ Partial Class frmMain
         '
         Me.Label17.Location = New System.Drawing.Point(40, 65)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(60, 15)
+        Me.Label17.Size = New System.Drawing.Size(60, 18)
         Me.Label17.TabIndex = 38
         Me.Label17.Text = "杭No1"
         '
@@ -101,7 +101,7 @@ Partial Class frmMain
         '
         Me.Label18.Location = New System.Drawing.Point(39, 137)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(60, 15)
+        Me.Label18.Size = New System.Drawing.Size(60, 18)
         Me.Label18.TabIndex = 36
         Me.Label18.Text = "杭No4"
         '
@@ -127,7 +127,7 @@ Partial Class frmMain
         '
         Me.Label21.Location = New System.Drawing.Point(40, 114)
         Me.Label21.Name = "Label21"
-        Me.Label21.Size = New System.Drawing.Size(60, 15)
+        Me.Label21.Size = New System.Drawing.Size(60, 18)
         Me.Label21.TabIndex = 35
         Me.Label21.Text = "杭No3"
         '
@@ -144,7 +144,7 @@ Partial Class frmMain
         '
         Me.Label78.Location = New System.Drawing.Point(125, 35)
         Me.Label78.Name = "Label78"
-        Me.Label78.Size = New System.Drawing.Size(70, 17)
+        Me.Label78.Size = New System.Drawing.Size(70, 18)
         Me.Label78.TabIndex = 183
         Me.Label78.Text = "分担割合"
         '
@@ -152,7 +152,7 @@ Partial Class frmMain
         '
         Me.Label22.Location = New System.Drawing.Point(40, 89)
         Me.Label22.Name = "Label22"
-        Me.Label22.Size = New System.Drawing.Size(60, 15)
+        Me.Label22.Size = New System.Drawing.Size(60, 18)
         Me.Label22.TabIndex = 40
         Me.Label22.Text = "杭No2"
         '
@@ -207,7 +207,7 @@ Partial Class frmMain
         '
         Me.Label224.Location = New System.Drawing.Point(38, 72)
         Me.Label224.Name = "Label224"
-        Me.Label224.Size = New System.Drawing.Size(100, 15)
+        Me.Label224.Size = New System.Drawing.Size(100, 18)
         Me.Label224.TabIndex = 51
         Me.Label224.Text = "余裕高"
         '
@@ -215,7 +215,7 @@ Partial Class frmMain
         '
         Me.Label31.Location = New System.Drawing.Point(39, 24)
         Me.Label31.Name = "Label31"
-        Me.Label31.Size = New System.Drawing.Size(100, 15)
+        Me.Label31.Size = New System.Drawing.Size(100, 18)
         Me.Label31.TabIndex = 49
         Me.Label31.Text = "H.H.W.L"
         '
@@ -241,7 +241,7 @@ Partial Class frmMain
         '
         Me.Label221.Location = New System.Drawing.Point(38, 48)
         Me.Label221.Name = "Label221"
-        Me.Label221.Size = New System.Drawing.Size(100, 15)
+        Me.Label221.Size = New System.Drawing.Size(100, 18)
         Me.Label221.TabIndex = 50
         Me.Label221.Text = "設計波高"
         '
@@ -301,7 +301,7 @@ Partial Class frmMain
         '
         Me.Label11.Location = New System.Drawing.Point(14, 20)
         Me.Label11.Name = "Label11"
-        Me.Label11.Size = New System.Drawing.Size(50, 15)
+        Me.Label11.Size = New System.Drawing.Size(50, 18)
         Me.Label11.TabIndex = 39
         Me.Label11.Text = "Xの値"
         '
@@ -606,7 +606,7 @@ Partial Class frmMain
         '
         Me.Label8.Location = New System.Drawing.Point(30, 85)
         Me.Label8.Name = "Label8"
-        Me.Label8.Size = New System.Drawing.Size(90, 15)
+        Me.Label8.Size = New System.Drawing.Size(90, 18)
         Me.Label8.TabIndex = 41
         Me.Label8.Text = "任意高さ(m)"
         '

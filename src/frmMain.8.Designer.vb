@@ -776,6 +776,7 @@ Partial Class frmMain
         '
         'Btn_PicSoku_Right
         '
+        Me.Btn_PicSoku_Right.BackColor = System.Drawing.SystemColors.Control
         Me.Btn_PicSoku_Right.Location = New System.Drawing.Point(430, 2)
         Me.Btn_PicSoku_Right.Margin = New System.Windows.Forms.Padding(4)
         Me.Btn_PicSoku_Right.Name = "Btn_PicSoku_Right"
@@ -786,6 +787,7 @@ Partial Class frmMain
         '
         'Btn_PicSoku_Left
         '
+        Me.Btn_PicSoku_Left.BackColor = System.Drawing.SystemColors.Control
         Me.Btn_PicSoku_Left.Location = New System.Drawing.Point(370, 2)
         Me.Btn_PicSoku_Left.Margin = New System.Windows.Forms.Padding(4)
         Me.Btn_PicSoku_Left.Name = "Btn_PicSoku_Left"

@@ -13,10 +13,7 @@ Partial Public Class frmMain
         ' Each flag below is 0 for the named radio button and 1 for any other state of its group,
         ' including none checked.
         If Rdb_GaiY_Kangen.Checked = True Then CJ.HFlg = 0 Else CJ.HFlg = 1
-        ' CDbl, unlike the Val calls in the rest of this routine, throws InvalidCastException on
-        ' an empty or non-numeric entry. This box must hold a number, or every setting below it is
-        ' left unassigned.
-        CJ.NiniH = CDbl(Txt_GaiY_NiniTakasa.Text)
+        CJ.NiniH = Val(Txt_GaiY_NiniTakasa.Text)
 
         '--ケーソン条件--------------------------------------------------------
         'ケーソン条件　浮遊／着床

@@ -237,11 +237,9 @@ Partial Public Class frmMain
 
         End If
 
-        ' CDbl raises an exception on empty or non-numeric text, unlike the Val reads used
-        ' elsewhere.
-        DOS.Dalph(0) = CDbl(Txt_KhAlfa_Nkh.Text)
-        DOS.Dalph(1) = CDbl(Txt_KhAlfa_E0kh.Text)
-        DOS.Qu_Bunbo = CDbl(Txt_Calqu_X.Text)
+        DOS.Dalph(0) = Val(Txt_KhAlfa_Nkh.Text)
+        DOS.Dalph(1) = Val(Txt_KhAlfa_E0kh.Text)
+        DOS.Qu_Bunbo = Val(Txt_Calqu_X.Text)
 
     End Sub
 

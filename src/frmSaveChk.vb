@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Asks whether to save the changed data. SaveChkIndex: 0 保存する, 1 保存しない, 2 キャンセル
-''' (closing by the box counts as cancel).
+''' (closing by the box counts as cancel). Without a licence (SP_MODE -1) 保存する is off.
 ''' </summary>
 Public Class frmSaveChk
     Inherits System.Windows.Forms.Form
@@ -32,7 +32,9 @@ Public Class frmSaveChk
     End Sub
 
     Private Sub frmSaveChk_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.VisibleChanged
-        If Me.Visible Then SaveChkIndex = 2
+        If Me.Visible = False Then Exit Sub
+        SaveChkIndex = 2
+        CB_Save.Enabled = (SP_MODE <> -1)
     End Sub
 
     Private Sub CB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CB_Save.Click, CB_NoSave.Click, CB_Cancel.Click

@@ -174,6 +174,20 @@ Namespace AEC.Grid
             MyBase.OnCellEndEdit(e)
         End Sub
 
+        ''' <summary>Text being typed is put into the cell before the form hears that the cell is left.</summary>
+        Protected Overrides Sub OnCellLeave(ByVal e As DataGridViewCellEventArgs)
+            If IsCurrentCellInEditMode Then CommitEdit(DataGridViewDataErrorContexts.Commit)
+            MyBase.OnCellLeave(e)
+        End Sub
+
+        ''' <summary>Leaving the grid leaves its current cell, as on Windows; Mono's grid doesn't say so.</summary>
+        Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+            If CurrentCell IsNot Nothing AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then
+                OnCellLeave(New DataGridViewCellEventArgs(CurrentCell.ColumnIndex, CurrentCell.RowIndex))
+            End If
+            MyBase.OnLeave(e)
+        End Sub
+
         ''' <summary>Draws the text of text cells and row headers itself: Mono leaves it out when the
         ''' row is lower than the font's line (the grids' rows are 17 to 21 pixels).</summary>
         Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)

@@ -68,6 +68,29 @@ Public Class FileTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SaveCheck_SaveChoice_OnlyUnderALicence()
+        App.MainForm()
+        Dim offered(1) As Boolean
+        Try
+            FILE_IO.FState.Dirty = -1
+            SaveCheckAnswered(Sub(d)
+                                  offered(0) = d.CB_Save.Enabled
+                                  d.Close()
+                              End Sub)
+            License.SP_MODE = 1
+            SaveCheckAnswered(Sub(d)
+                                  offered(1) = d.CB_Save.Enabled
+                                  d.Close()
+                              End Sub)
+        Finally
+            License.SP_MODE = -1
+            FILE_IO.FState.Dirty = 0
+        End Try
+        Assert.False(offered(0))
+        Assert.True(offered(1))
+    End Sub
+
     Private Function SaveCheckAnswered(ByVal answer As Action(Of frmSaveChk)) As Integer
         Dim result As Integer
         App.Answer(Sub() result = FILE_IO.SaveCheck(),

@@ -88,6 +88,29 @@ Public Class GridTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub GPow_TextBeingTyped_IsKeptWhenTheCasesArePaged()
+        Dim f As frmMain = App.MainForm()
+        Dim g As DataGridView = f.GridofGPow1
+        Try
+            f.Tool_Bt02.Checked = True
+            f.Tab_C002.SelectedIndex = 4
+            g.Focus()
+            g.CurrentCell = g(3, 0)
+            g.BeginEdit(True)
+            g.EditingControl.Text = "Tug"
+            f.Btn_Hgai_Right.Focus()
+            f.Btn_Hgai_Right.PerformClick()
+            Assert.Equal(1, f.Cmb_Hgai_CaseNo.SelectedIndex)
+            f.Btn_Hgai_Left.PerformClick()
+            Assert.Equal("Tug", g(3, 0).Value)
+            Assert.Equal("Tug", include.GAI.Hgai(0).H(0).Name)
+        Finally
+            f.Tool_Bt00.Checked = True
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
     Private Shared Sub TypeIn(ByVal g As DataGridView, ByVal row As Integer, ByVal col As Integer, ByVal text As String)
         g.CurrentCell = g(col, row)
         g.BeginEdit(True)

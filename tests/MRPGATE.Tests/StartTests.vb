@@ -12,4 +12,20 @@ Public Class StartTests
         Assert.True(f.Tool_Bt00.Checked)
     End Sub
 
+    <Fact>
+    Public Sub Start_ReadsTheSavedStartUpVersionCheck()
+        Dim start As New Global.MRP_GATE.My.MyApplication()
+        Dim e As New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({}))
+        Try
+            SaveSetting("MRP_GATE", "Settings", "VerCheckFlag", "True")
+            start.MyApplication_Startup(start, e)
+            Assert.True(include.g_VerCheckFlag)
+            Assert.False(e.Cancel)
+        Finally
+            SaveSetting("MRP_GATE", "Settings", "VerCheckFlag", "False")
+        End Try
+        start.MyApplication_Startup(start, e)
+        Assert.False(include.g_VerCheckFlag)
+    End Sub
+
 End Class
