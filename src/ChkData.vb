@@ -14,6 +14,7 @@ Module ChkData
         'エラーが存在する場合は[ErrMsgMoji]、[ErrMsgTitl]に値を代入する
         'また常に[ErrCode]にも値を代入する
         Dim i, j, k, m, n As Integer
+        Dim Sntn_H As Double
 
         '「検討方向」を選択していない場合
         If (Khn.ChkDirectFlg(0) = 0 And Khn.ChkDirectFlg(1) = 0) Then
@@ -279,10 +280,10 @@ Module ChkData
 
         '杭への分担割合が[0.00~1.00]の範囲外の場合
         For i = 0 To 3
-            ' The magnitude is compared, so the sign of a share does not matter here. For example,
-            ' -0.5 passes and 1.2 fails. This runs for all four piles regardless of which cases
+            ' A share below 0.00 or above 1.00 fails. For example,
+            ' -0.5 and 1.2 both fail. This runs for all four piles regardless of which cases
             ' are marked.
-            If (Khn.ChkDirectFlg(0) = 1 And Math.Abs(CJ.BuntanL(i)) < 0.0) Or (Khn.ChkDirectFlg(0) = 1 And Math.Abs(CJ.BuntanL(i)) > 1.0) Then
+            If (Khn.ChkDirectFlg(0) = 1 And CJ.BuntanL(i) < 0.0) Or (Khn.ChkDirectFlg(0) = 1 And Math.Abs(CJ.BuntanL(i)) > 1.0) Then
                 ErrIndex = 0
                 ErNumber = 10
                 ErCode = "GMPE" & Format(ErNumber, "#0000")
@@ -293,7 +294,7 @@ Module ChkData
                 Chk_Data = 1
                 Exit Function
             End If
-            If (Khn.ChkDirectFlg(1) = 1 And Math.Abs(CJ.BuntanS(i)) < 0.0) Or (Khn.ChkDirectFlg(1) = 1 And Math.Abs(CJ.BuntanS(i)) > 1.0) Then
+            If (Khn.ChkDirectFlg(1) = 1 And CJ.BuntanS(i) < 0.0) Or (Khn.ChkDirectFlg(1) = 1 And Math.Abs(CJ.BuntanS(i)) > 1.0) Then
                 ErrIndex = 0
                 ErNumber = 10
                 ErCode = "GMPE" & Format(ErNumber, "#0000")
@@ -703,17 +704,16 @@ Module ChkData
                         For k = 0 To 3
                             If GAI.Hgai(i).H(j).KUIFlg(k) = 1 Then
                                 If Khn.KuiFlg = 0 Then
-                                    ' m is reused to hold the tip elevation, and CInt rounds it to
-                                    ' a whole number. For example, head 2.0 and length 30.4 give
-                                    ' -28.4, which becomes -28.
-                                    m = CInt(Khn.Hari_H(k \ 2) - KJ.Kokn4(k).Sb)
+                                    ' Sntn_H holds the tip elevation. For example, head 2.0 and
+                                    ' length 30.4 give -28.4.
+                                    Sntn_H = Khn.Hari_H(k \ 2) - KJ.Kokn4(k).Sb
                                 Else
-                                    m = CInt(Khn.Hari_H(k \ 2) - KJ.Hgata4(k).L)
+                                    Sntn_H = Khn.Hari_H(k \ 2) - KJ.Hgata4(k).L
                                 End If
 
                                 ' The load height must lie between the tip and the head, both ends
                                 ' inclusive.
-                                If (GAI.Hgai(i).H(j).Y > Khn.Hari_H(k \ 2)) Or (GAI.Hgai(i).H(j).Y < m) Then  '杭の範囲外に入力
+                                If (GAI.Hgai(i).H(j).Y > Khn.Hari_H(k \ 2)) Or (GAI.Hgai(i).H(j).Y < Sntn_H) Then  '杭の範囲外に入力
                                     ErrIndex = 0
                                     ErNumber = 24
                                     ErCode = "GMPE" & Format(ErNumber, "#0000")

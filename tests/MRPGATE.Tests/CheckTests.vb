@@ -38,4 +38,25 @@ Public Class CheckTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ChkData_NegativePileShare_IsRefused()
+        App.MainForm()
+        Try
+            FILE_IO.FileNew()
+            include.Khn.ChkDirectFlg(0) = 1
+            include.Khn.Hari_L(0) = 5
+            include.Khn.Hari_L(1) = 5
+            include.CJ.KjFlag(0, 0) = 1
+            include.CJ.KjFlag(0, 1) = "台風時"
+            include.CJ.KjFlag(0, 2) = 1
+            include.CJ.KjFlag(0, 4) = 2
+            include.CJ.BuntanL(0) = 1
+            include.CJ.BuntanL(1) = -0.5
+            Assert.Equal(1, ChkData.Chk_Data())
+            Assert.Equal(10, include.ErNumber)
+        Finally
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
 End Class
