@@ -110,12 +110,12 @@ Module Dsp_Msk
 
         ' With no outline lines it returns before clearing, leaving the picture as Draw_MSK
         ' cleared it.
-        If Ukiln.nl <= 0 Then Exit Sub
+        If Ukiln.nl <= 0 Then p1.Dispose() : p2.Dispose() : Exit Sub
         Pic_bm.Clear(Color.Black)
-        If pd.scl < 0.0001 Then Exit Sub
+        If pd.scl < 0.0001 Then p1.Dispose() : p2.Dispose() : Exit Sub
         For i = 0 To 1
             ' A zero span length for either pile pair leaves the picture blank.
-            If Khn.Hari_L(i) = 0 Then Exit Sub
+            If Khn.Hari_L(i) = 0 Then p1.Dispose() : p2.Dispose() : Exit Sub
         Next
         obFnt = New System.Drawing.Font("ＭＳ ゴシック", 11)
         obFnt2 = New System.Drawing.Font("ＭＳ ゴシック", 14)
@@ -215,6 +215,7 @@ Module Dsp_Msk
                     SB = New SolidBrush(Color.FromArgb(128, Color.DodgerBlue))
                 End If
                 Pic_bm.FillPolygon(SB, Pts, Drawing2D.FillMode.Winding)
+                SB.Dispose()
             Next
         End If
 
@@ -409,6 +410,10 @@ Module Dsp_Msk
             Pic_bm.DrawString(sWk, obFnt, Brushes.White, gxa, gya - N_Pixel * 0.5)
         Next
 
+        obFnt.Dispose()
+        obFnt2.Dispose()
+        p1.Dispose()
+        p2.Dispose()
     End Sub
 #End Region
 
@@ -447,10 +452,10 @@ Module Dsp_Msk
         Pic_bm.Clear(Color.Black)
 
         For i = 0 To 1
-            If Khn.Hari_L(i) = 0 Then Exit Sub
+            If Khn.Hari_L(i) = 0 Then p1.Dispose() : p2.Dispose() : SB.Dispose() : obFnt.Dispose() : obFnt2.Dispose() : Exit Sub
         Next
 
-        If pd.scl < 0.0001 Then Exit Sub
+        If pd.scl < 0.0001 Then p1.Dispose() : p2.Dispose() : SB.Dispose() : obFnt.Dispose() : obFnt2.Dispose() : Exit Sub
 
         If Flg = 0 Then
             Pic_bm.DrawString("側面図(杭No1,3)", obFnt2, Brushes.Yellow, 10, N_Pixel * 0.5)
@@ -665,6 +670,11 @@ Module Dsp_Msk
             End If
             Pic_bm.DrawString(dimName2, obFnt, Brushes.LightPink, gxa - 10 - N_Pixel, gya - 10 - N_Pixel * 0.5)
         Next
+        obFnt.Dispose()
+        obFnt2.Dispose()
+        p1.Dispose()
+        p2.Dispose()
+        SB.Dispose()
     End Sub
 #End Region
 
@@ -1729,6 +1739,7 @@ Module Dsp_Msk
                 ' BrushNum must be 0 to 49 to index Ds_Color.
                 Dim SB As New SolidBrush(Ds_Color(Jib(MSKDOSNO(j)).BrushNum(i)))
                 Pic_bm.FillPolygon(SB, Pts2, Drawing2D.FillMode.Winding)
+                SB.Dispose()
             Next
         Next
         Dim d As Integer
@@ -1786,6 +1797,7 @@ Module Dsp_Msk
                 End If
             Next
         Next
+        p1.Dispose()
     End Sub
 #End Region
 
