@@ -18,8 +18,8 @@ Module FILE_I_Ktlog
     Public Sub Read_KKui_Data(ByRef Kokn As KoknKui, ByVal FileName As String)
 
         ' File layout is a count line, then for each section a line holding Kuikei and ns,
-        ' followed by ns lines of five 11-character fields. Any read or parse error is swallowed,
-        ' leaving Kokn partly filled.
+        ' followed by ns lines of five 11-character fields. Any read or parse error is passed on
+        ' to the caller.
         Dim i                As Integer      '配列のカウンタ
         Dim k                As Integer      '文字のカウンタ
         Dim s                As String       '文字列
@@ -84,7 +84,7 @@ Module FILE_I_Ktlog
             End Using
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -98,7 +98,7 @@ Module FILE_I_Ktlog
 
         ' File layout is a group count line, then for each group a member count line, then for
         ' each member a line holding Sers and zz, followed by zz property lines in 10-character
-        ' fields. Errors are swallowed.
+        ' fields. Errors are passed on to the caller.
         Dim kui_num                 As Integer      '鋼材数
         Dim s                       As String       '文字列
         Dim j, l, m                 As Integer      'ループカウンタ
@@ -118,8 +118,8 @@ Module FILE_I_Ktlog
                 '   読込み (鋼材数)
                 ketal = Val(Mid(s, 1, 10))
 
-                ' Storage is fixed at indices 0 to 50. If all groups together list more than 51
-                ' members, the index error is swallowed and Ktlg_Num keeps its previous value.
+                ' Storage starts at indices 0 to 50 and grows when all groups together list more
+                ' than 51 members.
                 ReDim Hgata.Ktlg_Kui(50)
 
                 For l = 0 To ketal - 1
@@ -134,6 +134,7 @@ Module FILE_I_Ktlog
                         '   読み込み
                         s = sr.ReadLine()
 
+                        If m + start_punt > UBound(Hgata.Ktlg_Kui) Then ReDim Preserve Hgata.Ktlg_Kui(m + start_punt)
                         '   鋼材材料
                         Hgata.Ktlg_Kui(m + start_punt).Sers = Trim(Mid(s, 1, 10))
                         '   要素数
@@ -192,7 +193,7 @@ Module FILE_I_Ktlog
             End Using
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
