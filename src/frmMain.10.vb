@@ -183,10 +183,11 @@ Partial Public Class frmMain
             Next
         Next
 
-        ' Only Nami and Kaze are copied at the end. Cyoryu and Ship values are compared above but
-        ' are not copied in this function.
+        ' Nami, Kaze, Cyoryu and Ship are copied at the end.
         C_GAI.Nami.Copy(GAI.Nami)
         C_GAI.Kaze.Copy(GAI.Kaze)
+        C_GAI.Cyoryu.Copy(GAI.Cyoryu)
+        C_GAI.Ship.Copy(GAI.Ship)
 
         Return cnt
 
