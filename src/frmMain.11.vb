@@ -634,7 +634,7 @@ Partial Public Class frmMain
         Txt_RenketuChk_Kyoheni.MouseDown, Txt_Fmnu_Add_L.MouseDown, Txt_Fmnu_Add_S.MouseDown, Txt_UkiKaze_Add_L.MouseDown, Txt_UkiKaze_Add_S.MouseDown, _
         Txt_Pmnu_S_ShipL.MouseDown, Txt_Pmnu_Kissui.MouseDown, Txt_HKui2_L.MouseDown, Txt_HKui4_L.MouseDown, Txt_KKui4_L.MouseDown, Txt_KKui34_t.MouseDown, _
         Txt_KKui34_D.MouseDown, Txt_KKui3_L.MouseDown, Txt_KKui2_L.MouseDown, Txt_KKui12_t.MouseDown, Txt_KKui12_D.MouseDown, Txt_KKui1_L.MouseDown, _
-        Txt_HHari2_t2.MouseDown, Txt_HHari2_B.MouseDown, Txt_HHari2_H.MouseDown, Txt_HHari1_H.MouseDown, Txt_HHari1_t1.MouseDown, Txt_HHari1_t2.MouseDown, _
+        Txt_HHari2_t2.MouseDown, Txt_HHari2_t1.MouseDown, Txt_HHari2_B.MouseDown, Txt_HHari2_H.MouseDown, Txt_HHari1_H.MouseDown, Txt_HHari1_t1.MouseDown, Txt_HHari1_t2.MouseDown, _
         Txt_HHari1_B.MouseDown, Txt_KadoHari1_r.MouseDown, Txt_KadoHari1_t.MouseDown, Txt_KadoHari1_B.MouseDown, Txt_KadoHari1_H.MouseDown, _
         Txt_KadoHari2_r.MouseDown, Txt_KadoHari2_t.MouseDown, Txt_KadoHari2_B.MouseDown, Txt_KadoHari2_H.MouseDown
 
