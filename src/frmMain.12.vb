@@ -117,10 +117,10 @@ Partial Public Class frmMain
         ' next click in the picture becomes the start point.
         If bb.Name = "Btn_Msk_Exp" Then
             Disp_mode = 0
-            tssl1.Text = "拡大領域の終了位置をマウスの左ボタンで指定します.右ボタン(開始位置の指定に戻る)"
+            tssl1.Text = "拡大領域の開始位置をマウスの左ボタンで指定します.右ボタン(終了)"
         Else
             Disp_mode = 1
-            tssl1.Text = "縮小領域の終了位置をマウスの左ボタンで指定します.右ボタン(開始位置の指定に戻る)"
+            tssl1.Text = "縮小領域の開始位置をマウスの左ボタンで指定します.右ボタン(終了)"
         End If
     End Sub
 
