@@ -144,8 +144,8 @@ Partial Public Class frmMain
             Next
             errsw = 5
             ' The file path is taken from the first recent entry only when that entry is present.
-            If RecentFile(1).Text <> "" Then
-                GetFilePath(RecentFile(1).Text, MRP_GATE_FPATH, sPath)
+            If RecentFile(0).Text <> "" Then
+                GetFilePath(RecentFile(0).Text, MRP_GATE_FPATH, sPath)
             End If
 
             errsw = 6
