@@ -339,6 +339,7 @@ Partial Public Class frmMain
                     Dim Dlg As New frmRslt()
                     Dlg.StartPosition = FormStartPosition.CenterParent
                     Dlg.ShowDialog(Me)
+                    Dlg.Dispose()
                 End If
             End If
         End If

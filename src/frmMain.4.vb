@@ -15,12 +15,14 @@ Partial Public Class frmMain
             ErMsgMoji = "計算結果ファイルが見つかりません"
             ErMsgTitl = "エラー"
             frmError.ShowDialog()
+            OBJ_CalRst.Dispose()
             Exit Sub
         End If
 
 
         OBJ_CalRst.StartPosition = FormStartPosition.CenterParent
         OBJ_CalRst.ShowDialog(Me)                                'メインFormモーダル化
+        OBJ_CalRst.Dispose()
     End Sub
 
 
