@@ -87,11 +87,12 @@ Module include
             SkjFlg = c_khn.SkjFlg
             BbnFlg = c_khn.BbnFlg
 
-            ' These two writes go into this instance's existing ChkDirectFlg array instead of
+            ' These three writes go into this instance's existing ChkDirectFlg array instead of
             ' replacing it. init must therefore have run on the target first, or the array is
             ' Nothing and the assignment throws.
             ChkDirectFlg(0) = c_khn.ChkDirectFlg(0)
             ChkDirectFlg(1) = c_khn.ChkDirectFlg(1)
+            ChkDirectFlg(2) = c_khn.ChkDirectFlg(2)
 
             ' Clone returns Object, and assigning it back to a Double() relies on Option Strict
             ' Off. Each copy gets its own array, so later edits to Hari_H or Hari_L in one copy do
@@ -420,6 +421,7 @@ Module include
 
         Public Sub Copy(ByVal c_NJ As Nami_Joken)
 
+            Ns = c_NJ.Ns
             NamiSkiFlg = c_NJ.NamiSkiFlg
             H = c_NJ.H.Clone
             λFlg = c_NJ.λFlg.Clone
@@ -898,7 +900,7 @@ Module include
             ' hh, c0, kk and other arrays. Only ns and cokjn are separate per copy.
             Jib = c_Dos.Jib.Clone
             Kjib = c_Dos.Kjib.Clone
-            Dalph = c_Dos.Dalph
+            Dalph = c_Dos.Dalph.Clone
             Qu_Bunbo = c_Dos.Qu_Bunbo
 
         End Sub
@@ -951,6 +953,8 @@ Module include
             kh = c_Jib.kh.Clone
             ee = c_Jib.ee.Clone
 
+            BrushNum = c_Jib.BrushNum.Clone
+
         End Sub
     End Structure
 
@@ -994,6 +998,9 @@ Module include
             TenbFlg = c_Rst.TenbFlg.Clone
             Tenb = c_Rst.Tenb.Clone
             Nes_Tenb = c_Rst.Nes_Tenb.Clone
+            SkiFlg = c_Rst.SkiFlg
+            BbnFlg = c_Rst.BbnFlg
+            NeireFlg = c_Rst.NeireFlg
 
         End Sub
     End Structure

@@ -91,6 +91,21 @@ Public Class FileTests
         Assert.True(offered(1))
     End Sub
 
+    <Fact>
+    Public Sub ScreenChange_AfterAnAlphaEdit_MarksTheProjectChanged()
+        Dim f As frmMain = App.MainForm()
+        Try
+            FILE_IO.FileNew()
+            f.Tool_Bt04.Checked = True
+            f.Txt_KhAlfa_Nkh.Text = "5.0"
+            f.Tool_Bt00.Checked = True
+            Assert.Equal(-1, FILE_IO.FState.Dirty)
+        Finally
+            f.Tool_Bt00.Checked = True
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
     Private Function SaveCheckAnswered(ByVal answer As Action(Of frmSaveChk)) As Integer
         Dim result As Integer
         App.Answer(Sub() result = FILE_IO.SaveCheck(),
