@@ -124,7 +124,7 @@ Partial Public Class frmMain
         End If
     End Sub
 
-    Private Sub RadioButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rdb_Pic_Heimen.Click
+    Private Sub Rdb_Pic_Heimen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rdb_Pic_Heimen.Click
         MSKPICFLG = 2
         Call Dsp_Msk.Draw_MSK(MSKPICFLG, Pic_bm, Pic_gm)
 

@@ -330,9 +330,9 @@ Partial Public Class frmMain
 
                 ' WaitForExit blocks until the engine finishes, so CalData.txt is complete before
                 ' it is read below.
-                Dim hoge As Process = System.Diagnostics.Process.Start("VC_MRP_GATE.exe")
-                hoge.WaitForExit()
-                hoge.Dispose()
+                Dim CalProcess As Process = System.Diagnostics.Process.Start("VC_MRP_GATE.exe")
+                CalProcess.WaitForExit()
+                CalProcess.Dispose()
 
                 ' The result dialog is shown only when GetRstData does not return 1.
                 If GetRstData("CalData.txt") <> 1 Then
