@@ -96,7 +96,7 @@ Module ChkData
         ' The row count of the case grid on frmMain bounds the first index of CJ.KjFlag. Column 0
         ' is the 検討 mark, and any nonzero value counts as checked.
         For i = 0 To frmMain.GridofCombi000.RowCount - 1
-            If (CJ.KjFlag(i, 0) <> 0) Then
+            If (CJ.KjFlag(i, KNTPT) <> 0) Then
                 KjCnt = KjCnt + 1
             End If
         Next i
@@ -117,7 +117,7 @@ Module ChkData
             KjCnt = 0
             ' Column 1 holds the case name and is compared as a string. Only marked cases need a
             ' name, so unmarked rows may stay blank.
-            If (CJ.KjFlag(i, 0) <> 0) And (CJ.KjFlag(i, 1) = "") Then
+            If (CJ.KjFlag(i, KNTPT) <> 0) And (CJ.KjFlag(i, NAMEPT) = "") Then
                 ErrIndex = 0
                 ErNumber = 5
                 ErCode = "GMPE" & Format(ErNumber, "#0000")
@@ -133,10 +133,10 @@ Module ChkData
         '常時または異常時が入力されていない場合
         For i = 0 To frmMain.GridofCombi000.RowCount - 1
             KjCnt = 0
-            If (CJ.KjFlag(i, 0) <> 0) Then   '検討:○
+            If (CJ.KjFlag(i, KNTPT) <> 0) Then   '検討:○
                 ' Columns 2 and 3 are 常時 and 異常時. A marked case needs at least one of them
                 ' nonzero.
-                For j = 2 To 3
+                For j = JYOJIPT To IJYOUPT
                     If (CJ.KjFlag(i, j) <> 0) Then
                         KjCnt = KjCnt + 1
                     End If
@@ -158,10 +158,10 @@ Module ChkData
         'いずれかの潮位が入力していない場合
         For i = 0 To frmMain.GridofCombi000.RowCount - 1
             KjCnt = 0
-            If (CJ.KjFlag(i, 0) <> 0) Then   '検討:○
+            If (CJ.KjFlag(i, KNTPT) <> 0) Then   '検討:○
                 ' Columns 4 to 6 are the three tide levels. A marked case needs at least one of
                 ' them nonzero.
-                For j = 4 To 6
+                For j = HWLPT To NNIPT
                     If (CJ.KjFlag(i, j) <> 0) Then
                         KjCnt = KjCnt + 1
                     End If
@@ -182,16 +182,16 @@ Module ChkData
 
         '主たる外力の作用位置が杭の範囲外に入力されている場合
         For i = 0 To frmMain.GridofCombi000.RowCount - 1
-            If (CJ.KjFlag(i, 0) <> 0) Then  '検討:○
-                For j = 4 To 6
+            If (CJ.KjFlag(i, KNTPT) <> 0) Then  '検討:○
+                For j = HWLPT To NNIPT
                     ' Only a tide column equal to exactly 1 is range-checked. Column j reads
-                    ' Khn.Choi(j - 4), e.g. column 5 uses Choi(1).
+                    ' Khn.Choi(j - HWLPT), e.g. column 5 uses Choi(1).
                     If (CJ.KjFlag(i, j) = 1) Then  '潮位部を詳細設定した場合
                         ' With CJ.HFlg 0, Khn.Sk is added to the tide level; otherwise CJ.NiniH is
                         ' added. The sum must not exceed either pile head elevation, and equality
                         ' passes.
                         If (CJ.HFlg = 0) Then   'nengaをHPの場合
-                            If (Khn.Choi(j - 4) + Khn.Sk > Khn.Hari_H(0)) Or (Khn.Choi(j - 4) + Khn.Sk > Khn.Hari_H(1)) Then  '杭の範囲外に入力
+                            If (Khn.Choi(j - HWLPT) + Khn.Sk > Khn.Hari_H(0)) Or (Khn.Choi(j - HWLPT) + Khn.Sk > Khn.Hari_H(1)) Then  '杭の範囲外に入力
                                 ErrIndex = 0
                                 ErNumber = 8
                                 ErCode = "GMPE" & Format(ErNumber, "#0000")
@@ -203,7 +203,7 @@ Module ChkData
                                 Exit Function
                             End If
                         Else                 'ねん着水位をHにした場合
-                            If (Khn.Choi(j - 4) + CJ.NiniH > Khn.Hari_H(0)) Or (Khn.Choi(j - 4) + CJ.NiniH > Khn.Hari_H(1)) Then  '杭の範囲外に入力
+                            If (Khn.Choi(j - HWLPT) + CJ.NiniH > Khn.Hari_H(0)) Or (Khn.Choi(j - HWLPT) + CJ.NiniH > Khn.Hari_H(1)) Then  '杭の範囲外に入力
                                 ErrIndex = 0
                                 ErNumber = 8
                                 ErCode = "GMPE" & Format(ErNumber, "#0000")
@@ -222,7 +222,7 @@ Module ChkData
 
         '杭への分担割合が入力されていない場合
         For i = 0 To frmMain.GridofCombi000.RowCount - 1
-            If (CJ.KjFlag(i, 0) <> 0) Then   '検討:○
+            If (CJ.KjFlag(i, KNTPT) <> 0) Then   '検討:○
                 ' Column 12 equal to 0 means the shares must be entered by hand. For each checked
                 ' direction, at least one of the four shares must be nonzero. Their sum is not
                 ' checked.
@@ -695,8 +695,8 @@ Module ChkData
         End If
 
         '水平力の作用位置が杭の範囲外に入力されている場合
-        For i = 0 To 9
-            If (CJ.KjFlag(i, 0) = 1) Then  '検討:○
+        For i = 0 To MAXKNTNUM - 1
+            If (CJ.KjFlag(i, KNTPT) = 1) Then  '検討:○
                 For j = 0 To 3
                     ' Each case has four horizontal forces. A force is tested against every pile
                     ' whose KUIFlg entry is 1.

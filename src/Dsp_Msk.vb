@@ -575,10 +575,10 @@ Module Dsp_Msk
         Next
         ' Each of the three levels is shown if any of the 10 rows has column 0 set together with
         ' that level's column (4, 5 or 6).
-        For i = 0 To 9      '杭No1,3の杭 
-            If CJ.KjFlag(i, 0) = 1 And CJ.KjFlag(i, 4) = 1 Then ChoiFlg(0) = 1      'WH
-            If CJ.KjFlag(i, 0) = 1 And CJ.KjFlag(i, 5) = 1 Then ChoiFlg(1) = 1      'ST
-            If CJ.KjFlag(i, 0) = 1 And CJ.KjFlag(i, 6) = 1 Then ChoiFlg(2) = 1
+        For i = 0 To MAXKNTNUM - 1      '杭No1,3の杭 
+            If CJ.KjFlag(i, KNTPT) = 1 And CJ.KjFlag(i, HWLPT) = 1 Then ChoiFlg(0) = 1      'WH
+            If CJ.KjFlag(i, KNTPT) = 1 And CJ.KjFlag(i, LWLPT) = 1 Then ChoiFlg(1) = 1      'ST
+            If CJ.KjFlag(i, KNTPT) = 1 And CJ.KjFlag(i, NNIPT) = 1 Then ChoiFlg(2) = 1
         Next
 
 
@@ -891,8 +891,8 @@ Module Dsp_Msk
         ' The inner Exit For leaves only the j loop. So the level comes from the last row i that
         ' has any of columns 4 to 6 set, using the lowest such column in that row. With no flag
         ' set, the local Choi stays 0. This local shadows the module-level Choi.
-        For i As Integer = 0 To 9
-            For j As Integer = 4 To 6
+        For i As Integer = 0 To MAXKNTNUM - 1
+            For j As Integer = HWLPT To NNIPT
                 If CJ.KjFlag(i, j) = 1 Then
                     Choi = Khn.Choi(j - 4)
                     Exit For

@@ -73,7 +73,7 @@ Module FILE_IO
         GAI.Kaze.Init()
         GAI.Cyoryu.Init()
         GAI.Ship.Init()
-        For i As Integer = 0 To 9
+        For i As Integer = 0 To MAXKNTNUM - 1
             GAI.Hgai(i).Init()
             For j As Integer = 0 To 3
                 GAI.Hgai(i).H(j).Init()
@@ -134,7 +134,7 @@ Module FILE_IO
         C_GAI.Kaze.Init()
         C_GAI.Cyoryu.Init()
         C_GAI.Ship.Init()
-        For i As Integer = 0 To 9
+        For i As Integer = 0 To MAXKNTNUM - 1
             C_GAI.Hgai(i).Init()
             For j As Integer = 0 To 3
                 C_GAI.Hgai(i).H(j).Init()
@@ -191,7 +191,7 @@ Module FILE_IO
         C_GAI.Kaze.Copy(GAI.Kaze)
         C_GAI.Cyoryu.Copy(GAI.Cyoryu)
         C_GAI.Ship.Copy(GAI.Ship)
-        For i As Integer = 0 To 9
+        For i As Integer = 0 To MAXKNTNUM - 1
             For j As Integer = 0 To 3
                 C_GAI.Hgai(i).H(j).Copy(GAI.Hgai(i).H(j))
             Next j
@@ -741,7 +741,7 @@ Module FILE_IO
                 strBuffer = sr.ReadLine
                 ' Ten configurations of three lines each: flag, name, and the 60-column field
                 ' line.
-                For i = 0 To 9    '杭構成
+                For i = 0 To MAXKNTNUM - 1    '杭構成
 
                     strBuffer = sr.ReadLine
                     ' KjFlag(i, 0) = 1 also decides whether GetRstData expects a result block for
@@ -1016,7 +1016,7 @@ Module FILE_IO
 
                 '他外力
                 strBuffer = sr.ReadLine
-                For i = 0 To 9  'Case数
+                For i = 0 To MAXKNTNUM - 1  'Case数
 
                     strBuffer = sr.ReadLine
                     For j = 0 To 3
@@ -1462,7 +1462,7 @@ Module FILE_IO
                 ' each. Field k starts at column 5 × (k − 2) + 1, so KjFlag(i, 9) sits in columns
                 ' 36–40, and the line is 60 columns in all. KjFlag(i, 1), the name, goes on the
                 ' line before.
-                For i = 0 To 9
+                For i = 0 To MAXKNTNUM - 1
                     strBuffer = ValToStr(CJ.KjFlag(i, 0), "0", 5)               '杭の種類
                     sw1.WriteLine(strBuffer)
                     strBuffer = CJ.KjFlag(i, 1)
@@ -1743,7 +1743,7 @@ Module FILE_IO
                 '他荷重
                 strBuffer = "$他外力"
                 sw1.WriteLine(strBuffer)
-                For i = 0 To 9
+                For i = 0 To MAXKNTNUM - 1
                     strBuffer = "$case" & i + 1
                     sw1.WriteLine(strBuffer)
                     For j = 0 To 3
@@ -2068,7 +2068,7 @@ Module FILE_IO
                 Rst.Init()
 
                 For i = 0 To 1
-                    For j = 0 To 9
+                    For j = 0 To MAXKNTNUM - 1
                         Rst.OrykShji(i, j).Init()
                         For k = 0 To 3
                             Rst.OrykShji(i, j).Kui(k).Init()
@@ -2091,7 +2091,7 @@ Module FILE_IO
                     If Khn.ChkDirectFlg(i) = 1 Then
 
 
-                        For j = 0 To 9
+                        For j = 0 To MAXKNTNUM - 1
                             If CJ.KjFlag(j, 0) = 1 Then
                                 sr.ReadLine()
 

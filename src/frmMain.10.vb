@@ -148,7 +148,7 @@ Partial Public Class frmMain
         If GAI.Ship.Kenin_Pow <> C_GAI.Ship.Kenin_Pow Then cnt = -1
 
         '杭水平材と垂直材の荷重計算データのチェック
-        For I = 0 To 9
+        For I = 0 To MAXKNTNUM - 1
             For J = 0 To 3
                 '水平材
                 If GAI.Hgai(I).H(J).Check <> C_GAI.Hgai(I).H(J).Check Then cnt = -1

@@ -421,7 +421,7 @@ Partial Public Class frmMain
             Get_Grid_Hgai_Data(GridofGPow1, GridofGPow2, GAI.Hgai(ActiveHgaiIndex))
             ' Always walks the ten case slots 0 to 9, whatever the combo box holds, and skips only
             ' the active case.
-            For Num = 0 To 9 '最大10
+            For Num = 0 To MAXKNTNUM - 1 '最大10
                 If Not Num = ActiveHgaiIndex Then
                     ' Each case has four horizontal (H) and four vertical (V) load entries, each
                     ' with four per-pile flags in KUIFlg.

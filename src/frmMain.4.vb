@@ -464,7 +464,7 @@ Partial Public Class frmMain
 
         Dim I As Integer
         Cmb_Hgai_CaseNo.Items.Clear()
-        For I = 0 To 9
+        For I = 0 To MAXKNTNUM - 1
             Cmb_Hgai_CaseNo.Items.Add("Case" & CType((I + 1), String))
         Next I
         Call Set_Grid_GPow1(GridofGPow1)

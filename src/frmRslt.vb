@@ -43,7 +43,7 @@ Public Class frmRslt
 
         For i = 0 To 1
             If Khn.ChkDirectFlg(i) = 1 Then
-                For j = 0 To 9
+                For j = 0 To MAXKNTNUM - 1
                     If CJ.KjFlag(j, 0) = 1 Then
                         With Rst.OrykShji(i, j)
                             Grid.Rows.Add("【" & Hoko(i) & "】 " & Rst.Name(j))

@@ -187,10 +187,8 @@ Module include
             ReDim KjFlag(MAXKNTNUM - 1, 14)
             For i As Integer = 0 To MAXKNTNUM - 1
                 For j As Integer = 0 To 14
-                    ' The literal 1 stands for NAMEPT, so a change to that constant must be made
-                    ' here too.
-                    If j = 1 Then
-                        KjFlag(i, j) = "" ' (NAMEPT)
+                    If j = NAMEPT Then
+                        KjFlag(i, j) = ""
                     Else
                         KjFlag(i, j) = 0
                     End If
