@@ -465,7 +465,7 @@ Partial Public Class frmMain
         Dim I As Integer
         Cmb_Hgai_CaseNo.Items.Clear()
         For I = 0 To MAXKNTNUM - 1
-            Cmb_Hgai_CaseNo.Items.Add("Case" & CType((I + 1), String))
+            Cmb_Hgai_CaseNo.Items.Add("Case" & (I + 1))
         Next I
         Call Set_Grid_GPow1(GridofGPow1)
         Call Set_Grid_GPow2(GridofGPow2)
