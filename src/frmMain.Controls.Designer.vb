@@ -326,14 +326,14 @@ Partial Class frmMain
     Friend WithEvents Rdb_Dasetu_Naka29 As System.Windows.Forms.RadioButton
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
-    Friend WithEvents GridofWave As MRP_GATE.GARDENIA_GRID
+    Friend WithEvents GridofWave As AEC.Grid.AEC_GRID
     Friend WithEvents Grp_Lbuntan As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofCombi000 As MRP_GATE.GARDENIA_GRID
-    Friend WithEvents GridofKuiSeko As MRP_GATE.GARDENIA_GRID
-    Friend WithEvents GridofFsk0 As GARDENIA_GRID
-    Friend WithEvents GridofFsk1 As GARDENIA_GRID
+    Friend WithEvents GridofCombi000 As AEC.Grid.AEC_GRID
+    Friend WithEvents GridofKuiSeko As AEC.Grid.AEC_GRID
+    Friend WithEvents GridofFsk0 As AEC_GRID
+    Friend WithEvents GridofFsk1 As AEC_GRID
     Friend WithEvents Grp_Fsk As System.Windows.Forms.GroupBox
-    Friend WithEvents GridofDoso As GARDENIA_GRID
+    Friend WithEvents GridofDoso As AEC_GRID
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
     Friend WithEvents tssl2 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents Gpb_Sijijyu As System.Windows.Forms.GroupBox

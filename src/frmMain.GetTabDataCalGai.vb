@@ -132,7 +132,7 @@ Partial Public Class frmMain
     ''' 　機能  ：　Combi000に表示されている項目から、
     ''''            外力、地盤条件、ケーソン条件のデータをグリッドに記録　
     ''' </summary>
-    Private Sub Get_Grid_Combi_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_Combi_Data(ByVal Grid As AEC_GRID)
 
         Grid.EndEdit()
         ' ReDim without Preserve drops the previous flags and resizes to the current grid. Hidden
@@ -168,7 +168,7 @@ Partial Public Class frmMain
     ''' 　関数名：　Private sub Get_Grid_KuiSeko_Data
     ''' 　機能  ：　杭仕様条件の杭頭条件をグリッドから抜き出し記録　
     ''' </summary>
-    Private Sub Get_Grid_KuiSeko_Data(ByVal Grid As GARDENIA_GRID _
+    Private Sub Get_Grid_KuiSeko_Data(ByVal Grid As AEC_GRID _
                                       , ByRef Sntn() As Calc_Joken.kui_sekou.kui_Sji_Sntn, ByVal num As Integer)
         Dim i As Integer = 0
 
@@ -275,7 +275,7 @@ Partial Public Class frmMain
     ''' 　機能  ：　波高・波長・波形勾配・波による波力充実の範囲Tabから
     ''''            データをグリッドに記録　
     ''' </summary>
-    Private Sub Get_Grid_Nami_Data(ByVal Grid As GARDENIA_GRID)
+    Private Sub Get_Grid_Nami_Data(ByVal Grid As AEC_GRID)
         Dim i As Integer, j As Integer = 0
         Grid.EndEdit()
         For i = 0 To Grid.RowCount - 1
@@ -300,7 +300,7 @@ Partial Public Class frmMain
     ''' 　関数名：　Private sub Get_Grid_Hgai_Data 
     ''' 　機能  ：　抗外力のデータをグリッドに記録　
     ''' </summary>
-    Private Sub Get_Grid_Hgai_Data(ByVal Grid1 As GARDENIA_GRID, ByVal Grid2 As GARDENIA_GRID _
+    Private Sub Get_Grid_Hgai_Data(ByVal Grid1 As AEC_GRID, ByVal Grid2 As AEC_GRID _
                                       , ByRef Hgai As HokaGai_Joken)
         Dim i As Integer, j As Integer
 

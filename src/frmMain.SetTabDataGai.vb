@@ -13,7 +13,7 @@ Partial Public Class frmMain
     '   【引数】 Sntn() As kui_Sji_Sntn     : 杭夾角配列
     '            num As Integer             : 船体横断(1,3段),船体横断(4,6段)=2
     '-------------------------------------------------------------------------------
-    Private Sub Set_Grid_KuiSeko_Data(ByVal Grid As GARDENIA_GRID, ByVal Sntn() As kui_Sji_Sntn, ByVal num As Integer)
+    Private Sub Set_Grid_KuiSeko_Data(ByVal Grid As AEC_GRID, ByVal Sntn() As kui_Sji_Sntn, ByVal num As Integer)
 
         Dim NODE1 As Integer
         Dim COLUMN1 As Integer
@@ -66,7 +66,7 @@ Partial Public Class frmMain
     '-------------------------------------------------------------------------------
     '   Gridの表示設定(支持力)
     '
-    '   【引数】 Grid As GARDENIA_GRID       : 対象GRID
+    '   【引数】 Grid As AEC_GRID       : 対象GRID
     '            Index As Integer       : CheckedListBoxのインデクス
     '            p As Integer           : データ点
     '            q As Integer           : データ点
@@ -74,7 +74,7 @@ Partial Public Class frmMain
     '
     '
     '-------------------------------------------------------------------------------
-    Private Sub Set_Grid_KuiSeko_Visible(ByVal Grid As GARDENIA_GRID, ByVal Index As Integer, ByVal p As Integer, ByVal q As Integer, ByVal retu As Integer)
+    Private Sub Set_Grid_KuiSeko_Visible(ByVal Grid As AEC_GRID, ByVal Index As Integer, ByVal p As Integer, ByVal q As Integer, ByVal retu As Integer)
 
         Dim NODE1 As Integer
 
@@ -247,7 +247,7 @@ Partial Public Class frmMain
     '-------------------------------------------------------------------------------
     '   波高データの設定(Gridに設定)
     '-------------------------------------------------------------------------------
-    Private Sub Set_Grid_Wave_Data_Goda(ByVal Grid As GARDENIA_GRID)
+    Private Sub Set_Grid_Wave_Data_Goda(ByVal Grid As AEC_GRID)
 
         Dim NODE1 As Integer
 
@@ -264,7 +264,7 @@ Partial Public Class frmMain
     '-------------------------------------------------------------------------------
     '   外力荷重データの設定(Gridに設定)
     '-------------------------------------------------------------------------------
-    Private Sub Set_Grid_Hgai_Data(ByVal Grid1 As GARDENIA_GRID, ByVal Grid2 As GARDENIA_GRID, ByVal Hgai As HokaGai_Joken)
+    Private Sub Set_Grid_Hgai_Data(ByVal Grid1 As AEC_GRID, ByVal Grid2 As AEC_GRID, ByVal Hgai As HokaGai_Joken)
 
         Dim NODE1 As Integer
         Dim COLUMN1 As Integer

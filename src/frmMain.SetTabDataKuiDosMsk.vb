@@ -286,7 +286,7 @@ Partial Public Class frmMain
 
 	End Sub
 
-	Private Sub Set_Grid_Fsk_Data(ByVal Grid1 As MRP_GATE.GARDENIA_GRID, ByVal Grid2 As MRP_GATE.GARDENIA_GRID, ByVal FskKui As FskKui_Joken)
+	Private Sub Set_Grid_Fsk_Data(ByVal Grid1 As AEC.Grid.AEC_GRID, ByVal Grid2 As AEC.Grid.AEC_GRID, ByVal FskKui As FskKui_Joken)
 
 		Dim i, j As Integer
 
@@ -361,7 +361,7 @@ Partial Public Class frmMain
 
 	End Sub
 
-	Private Sub Set_Grid_Dos_Data(ByVal Grid As MRP_GATE.GARDENIA_GRID, ByVal jib As Jiban_Joken)
+	Private Sub Set_Grid_Dos_Data(ByVal Grid As AEC.Grid.AEC_GRID, ByVal jib As Jiban_Joken)
 
 		Me.Txt_Doso_NenKijyun.Text = Format$(jib.cokjn, "##0.000")
 		Dim i, j As Integer
