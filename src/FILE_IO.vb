@@ -343,9 +343,14 @@ Module FILE_IO
         GetFilePath(FileName, MRP_GATE_FPATH, MRP_GATE_FNAME)
 
         ' Only a name ending in lower-case "gtp" is read, since the comparison is case-sensitive.
-        ' The name is added to the recent list either way.
+        ' A name that is read only goes on the recent list when the read succeeds. A failed read
+        ' leaves the data untitled, so it is not saved over any file.
         If Right(FileName, 3) = "gtp" Then
-            OpenFile_mrp(FileName)
+            If OpenFile_mrp(FileName) <> 0 Then
+                MsgBox(FileName & "を開けません。", MsgBoxStyle.Critical, "読み込みエラー")
+                frmMain.Text = mrp_newName
+                Exit Function
+            End If
         End If
 
         UpdateFileMenu(FileName)
@@ -439,8 +444,8 @@ Module FILE_IO
 
     ''' <summary>
     ''' Saves to the file named by the window title. A title equal to mrp_newName means there is no
-    ''' file yet, so Save As runs instead. Returns 1 only when nothing follows frmMainName in the
-    ''' title.
+    ''' file yet, so Save As runs instead. Returns 0 once the file is written, and 1 when Save As
+    ''' is cancelled, the file cannot be written or nothing follows frmMainName in the title.
     ''' </summary>
     Function File_Save() As Integer
 
@@ -450,7 +455,7 @@ Module FILE_IO
         File_Save = 0
 
         If frmMain.Text = mrp_newName Then
-            File_Save_As()
+            If File_Save_As() = False Then File_Save = 1
             Exit Function
         End If
 
@@ -465,8 +470,7 @@ Module FILE_IO
             If Moji_Dir = 0 Then
                 FileName = MRP_GATE_FPATH & FileName & ".gtp"
             End If
-            OutFile_mrp(FileName, 0)
-            File_Save = 0
+            File_Save = OutFile_mrp(FileName, 0)
             GetFilePath(FileName, MRP_GATE_FPATH, MRP_GATE_FNAME)
         Else
             File_Save = 1  '*** add 03.01.10 ***
@@ -477,7 +481,7 @@ Module FILE_IO
     ''' <summary>
     ''' Asks for a name until the user confirms a new or existing file, or cancels. The dialog's own
     ''' overwrite prompt is off, so the MsgBox below is the only overwrite check. Returns True after
-    ''' writing and False on cancel.
+    ''' writing, and False on cancel or when the file cannot be written.
     ''' </summary>
     Function File_Save_As()
 
@@ -524,7 +528,7 @@ Module FILE_IO
         Loop
 
         If FileName <> "" Then
-            OutFile_mrp(FileName, 0)
+            If OutFile_mrp(FileName, 0) <> 0 Then Return False
             File_Save_As = True
             UpdateFileMenu(FileName)
             MRP_GATE_FNAME = Dir(FileName, FileAttribute.Normal)
@@ -562,8 +566,8 @@ Module FILE_IO
     End Function
 
     ''' <summary>
-    ''' Returns 0 when nothing is unsaved or File_Save returned non-zero. Returns 1 when the file
-    ''' was saved or the user chose not to save, and 2 on cancel. Callers stop only on 2, so 0 and 1
+    ''' Returns 0 when nothing is unsaved. Returns 1 when the file was saved or the user chose not
+    ''' to save, and 2 on cancel or when the save did not happen. Callers stop only on 2, so 0 and 1
     ''' both let the current data be replaced.
     ''' </summary>
     Function SaveCheck() As Integer
@@ -576,7 +580,7 @@ Module FILE_IO
                 If File_Save() = 0 Then
                     SaveCheck = 1    ' 保存成功
                 Else
-                    SaveCheck = 0    ' 未保存
+                    SaveCheck = 2    ' 未保存
                 End If
             ElseIf SaveChkIndex = 1 Then
                 SaveCheck = 1    ' 保存しない
@@ -1377,10 +1381,10 @@ Module FILE_IO
 
         End Try
 
-        ' Returns 0 whether or not the read succeeded. Any exception, including a missing file,
-        ' ends the read. Values read before it stay in the working data, and Mrp_Copy, the title
+        ' Returns 0 when read through, and 1 when any exception, including a missing file, ends
+        ' the read. Values read before it stay in the working data, and Mrp_Copy, the title
         ' update and the Dirty reset are skipped.
-        Return 0
+        Return Err_rt
 
     End Function
 
@@ -2038,9 +2042,10 @@ Module FILE_IO
 
         Catch ex As Exception
             '開けなかった場合
+            Return 1
         End Try
 
-        ' Returns 0 in every case. An error while writing is caught in the block above.
+        ' Returns 0 once written, and 1 when an error while writing is caught in the block above.
         Return 0
 
     End Function

@@ -178,9 +178,7 @@ Partial Public Class frmMain
             ' agp̒lꍇ
             ActiveFskIndex = Cmb_Fsk_Kui.SelectedIndex
 
-            ' CInt raises an exception on empty or non-numeric text and rounds fractions. The
-            ' leave handlers use Val for the same box instead, which gives 0.
-            FSK.Tai(ActiveFskIndex) = CInt(Txt_Fsk_Nensu.Text)
+            FSK.Tai(ActiveFskIndex) = Val(Txt_Fsk_Nensu.Text)
             Get_Grid_Fsk_Data(GridofFsk0, GridofFsk1, FSK.Gate(ActiveFskIndex))
 
             '' w^Df[^
@@ -204,7 +202,7 @@ Partial Public Class frmMain
                 ii = 1
             End If
 
-            FSK.Tai(ii) = CInt(Txt_Fsk_Nensu.Text)
+            FSK.Tai(ii) = Val(Txt_Fsk_Nensu.Text)
             FSK.TaiDbNen(ii) = Val(Txt_FskKui_Taiyou_Dnen.Text)
             FSK.TaiDb(ii) = Val(Txt_FskKui_Taiyou_Dbouritu.Text)
 

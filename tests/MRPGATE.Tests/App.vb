@@ -20,7 +20,7 @@ Module App
     Sub Answer(ByVal act As Action, ByVal answer As Func(Of Form, Boolean))
         Dim t As New Timer With {.Interval = 200}
         AddHandler t.Tick, Sub()
-                               For Each box As Form In Application.OpenForms
+                               For Each box As Form In Application.OpenForms.Cast(Of Form)().ToArray()
                                    If box.Visible AndAlso answer(box) Then
                                        t.Stop()
                                        Exit For

@@ -92,6 +92,68 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub SaveCheck_SaveThatDoesNotHappen_KeepsTheData()
+        Dim f As frmMain = App.MainForm()
+        Dim path As String = include.MRP_GATE_FPATH
+        Dim results(1) As Integer
+        Try
+            License.SP_MODE = 1
+            FILE_IO.FileNew()
+            FILE_IO.FState.Dirty = -1
+            App.Answer(Sub() results(0) = FILE_IO.SaveCheck(),
+                       Function(box)
+                           If TypeOf box Is frmSaveChk Then
+                               DirectCast(box, frmSaveChk).CB_Save.PerformClick()
+                               Return False
+                           End If
+                           If box Is f Then Return False
+                           box.Close()
+                           Return True
+                       End Function)
+            f.Text = include.frmMainName & "Unwritable"
+            include.MRP_GATE_FPATH = CurDir() & "\NoSuchFolder\"
+            results(1) = SaveCheckAnswered(Sub(d) d.CB_Save.PerformClick())
+        Finally
+            License.SP_MODE = -1
+            include.MRP_GATE_FPATH = path
+            FILE_IO.FileNew()
+            FILE_IO.FState.Dirty = 0
+        End Try
+        Assert.Equal({2, 2}, results)
+    End Sub
+
+    <Fact>
+    Public Sub File_Open_UnreadableFile_IsReportedAndNotListed()
+        Dim f As frmMain = App.MainForm()
+        Dim missing As String = CurDir() & "\Missing.gtp"
+        Try
+            f.Text = include.frmMainName & "Old"
+            Dim shown As String = App.AnswerMessage(Sub() FILE_IO.File_Open(1, missing))
+            Assert.Equal(missing & "を開けません。", shown)
+            Assert.Equal(include.mrp_newName, f.Text)
+            Assert.NotEqual(missing, FILE_IO.RecentFile(1).Text)
+        Finally
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ScreenChange_WithAnEmptyCorrosionYearsBox_StoresZero()
+        Dim f As frmMain = App.MainForm()
+        Try
+            FILE_IO.FileNew()
+            f.Tool_Bt03.Checked = True
+            include.FSK.Tai(0) = 30
+            f.Txt_Fsk_Nensu.Text = ""
+            f.Tool_Bt00.Checked = True
+            Assert.Equal(0, include.FSK.Tai(0))
+        Finally
+            f.Tool_Bt00.Checked = True
+            FILE_IO.FileNew()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ScreenChange_AfterAnAlphaEdit_MarksTheProjectChanged()
         Dim f As frmMain = App.MainForm()
         Try
